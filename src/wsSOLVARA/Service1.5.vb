@@ -1,0 +1,587 @@
+Option Strict On
+Option Explicit On
+
+Imports System
+Imports System.ComponentModel
+Imports System.Web.Services
+Imports System.Web.Services.Protocols
+Imports System.Xml.Serialization
+
+Namespace wsSOLVARA
+    
+    Partial Public Class Service1
+        Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
+        
+        '''<remarks/>
+        Public Function BeginSetPotsRate(ByVal org As String, ByVal exo As Double, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            ' The name passed to BeginInvoke must match a method on this class that carries
+            ' SoapDocumentMethodAttribute. The proxy reads the SOAP action and namespaces from
+            ' that method. The array is written positionally into the wrapped request element, so
+            ' org must stay before exo.
+            Return Me.BeginInvoke("SetPotsRate", New Object() {org, exo}, callback, asyncState)
+        End Function
+        
+        '''<remarks/>
+        Public Function EndSetPotsRate(ByVal asyncResult As System.IAsyncResult) As String
+            ' EndInvoke blocks until the reply arrives and rethrows any SOAP fault or transport
+            ' exception here rather than in BeginSetPotsRate. Pass only the IAsyncResult returned
+            ' by the matching Begin call.
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),String)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub SetPotsRateAsync(ByVal org As String, ByVal exo As Double)
+            ' Passing Nothing as userState lets the call proceed, but the completion handler then
+            ' cannot tell which request it belongs to. Use the longer overload when several calls
+            ' may be outstanding.
+            Me.SetPotsRateAsync(org, exo, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub SetPotsRateAsync(ByVal org As String, ByVal exo As Double, ByVal userState As Object)
+            ' The delegate is assigned on first use without locking. A race between two threads at
+            ' most creates two equal delegates for the same handler, so the outcome is unchanged.
+            If (Me.SetPotsRateOperationCompleted Is Nothing) Then
+                Me.SetPotsRateOperationCompleted = AddressOf Me.OnSetPotsRateOperationCompleted
+            End If
+            ' Every call reuses the one delegate stored above, so concurrent calls are told apart
+            ' only by userState. CancelAsync picks the call by that same object, so give each call
+            ' that must be cancellable its own state object.
+            Me.InvokeAsync("SetPotsRate", New Object() {org, exo}, Me.SetPotsRateOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnSetPotsRateOperationCompleted(ByVal arg As Object)
+            ' SetPotsRateCompletedEvent is the backing delegate Visual Basic creates for the
+            ' SetPotsRateCompleted event. When nobody has subscribed, the outcome is dropped here,
+            ' including any fault or transport error, so an unhandled async failure passes
+            ' silently.
+            If (Not (Me.SetPotsRateCompletedEvent) Is Nothing) Then
+                ' arg is always the InvokeCompletedEventArgs the proxy built for this operation,
+                ' so the cast cannot fail for calls started through SetPotsRateAsync.
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                ' When the call was started from the Windows Forms UI thread, this event is raised
+                ' on that same thread through the synchronization context captured when the call
+                ' began. Handlers may touch controls directly. Read Error before the result,
+                ' because the result accessor throws when the call failed or was cancelled.
+                RaiseEvent SetPotsRateCompleted(Me, New SetPotsRateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/SetTaxRate", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function SetTaxRate(ByVal org As String, ByVal exx As Double) As String
+            ' Invoke blocks the calling thread for the whole round trip. It throws SoapException
+            ' when the service returns a fault and WebException when the request cannot be
+            ' delivered or times out.
+            Dim results() As Object = Me.Invoke("SetTaxRate", New Object() {org, exx})
+            ' results(0) holds the return element. A nil or absent element yields Nothing here
+            ' rather than an exception, so callers must allow for a Nothing reply.
+            Return CType(results(0),String)
+        End Function
+        
+        '''<remarks/>
+        Public Function BeginSetTaxRate(ByVal org As String, ByVal exx As Double, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            ' The callback given to a Begin method runs on a thread-pool thread, not the UI
+            ' thread. Code in it must marshal back with Control.Invoke before touching a form.
+            Return Me.BeginInvoke("SetTaxRate", New Object() {org, exx}, callback, asyncState)
+        End Function
+        
+        '''<remarks/>
+        Public Function EndSetTaxRate(ByVal asyncResult As System.IAsyncResult) As String
+            ' Like EndSetPotsRate, this rethrows server faults at the End call. Wrap the End call,
+            ' not the Begin call, to catch them.
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),String)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub SetTaxRateAsync(ByVal org As String, ByVal exx As Double)
+            Me.SetTaxRateAsync(org, exx, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub SetTaxRateAsync(ByVal org As String, ByVal exx As Double, ByVal userState As Object)
+            If (Me.SetTaxRateOperationCompleted Is Nothing) Then
+                Me.SetTaxRateOperationCompleted = AddressOf Me.OnSetTaxRateOperationCompleted
+            End If
+            ' exx is written as an xsd:double using invariant formatting, so the decimal point is
+            ' always "." whatever the terminal's regional settings. For example, 0.05 goes out as
+            ' 0.05, never 0,05.
+            Me.InvokeAsync("SetTaxRate", New Object() {org, exx}, Me.SetTaxRateOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnSetTaxRateOperationCompleted(ByVal arg As Object)
+            If (Not (Me.SetTaxRateCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent SetTaxRateCompleted(Me, New SetTaxRateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/SendMessage", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function SendMessage(ByVal lid As Long, ByVal org As String, ByVal grp As String, ByVal txt As String) As String
+            ' The argument order lid, org, grp, txt must match the operation's parameter order,
+            ' because the values are matched to the wrapped element's children by position. lid
+            ' goes out as an xsd:long.
+            Dim results() As Object = Me.Invoke("SendMessage", New Object() {lid, org, grp, txt})
+            Return CType(results(0),String)
+        End Function
+        
+        '''<remarks/>
+        Public Function BeginSendMessage(ByVal lid As Long, ByVal org As String, ByVal grp As String, ByVal txt As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("SendMessage", New Object() {lid, org, grp, txt}, callback, asyncState)
+        End Function
+        
+        '''<remarks/>
+        Public Function EndSendMessage(ByVal asyncResult As System.IAsyncResult) As String
+            ' A fault raised while SendMessage runs on the server reaches the caller here as a
+            ' SoapException.
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),String)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub SendMessageAsync(ByVal lid As Long, ByVal org As String, ByVal grp As String, ByVal txt As String)
+            Me.SendMessageAsync(lid, org, grp, txt, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub SendMessageAsync(ByVal lid As Long, ByVal org As String, ByVal grp As String, ByVal txt As String, ByVal userState As Object)
+            If (Me.SendMessageOperationCompleted Is Nothing) Then
+                Me.SendMessageOperationCompleted = AddressOf Me.OnSendMessageOperationCompleted
+            End If
+            Me.InvokeAsync("SendMessage", New Object() {lid, org, grp, txt}, Me.SendMessageOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnSendMessageOperationCompleted(ByVal arg As Object)
+            If (Not (Me.SendMessageCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent SendMessageCompleted(Me, New SendMessageCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/AddGroup", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function AddGroup(ByVal org As String, ByVal grp As String, ByVal pwd As String) As String
+            ' org, grp and pwd are positional. Swapping two of these strings still serializes
+            ' without error but sends the values under the wrong element names.
+            Dim results() As Object = Me.Invoke("AddGroup", New Object() {org, grp, pwd})
+            Return CType(results(0),String)
+        End Function
+        
+        '''<remarks/>
+        Public Function BeginAddGroup(ByVal org As String, ByVal grp As String, ByVal pwd As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("AddGroup", New Object() {org, grp, pwd}, callback, asyncState)
+        End Function
+        
+        '''<remarks/>
+        Public Function EndAddGroup(ByVal asyncResult As System.IAsyncResult) As String
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),String)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub AddGroupAsync(ByVal org As String, ByVal grp As String, ByVal pwd As String)
+            Me.AddGroupAsync(org, grp, pwd, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub AddGroupAsync(ByVal org As String, ByVal grp As String, ByVal pwd As String, ByVal userState As Object)
+            If (Me.AddGroupOperationCompleted Is Nothing) Then
+                Me.AddGroupOperationCompleted = AddressOf Me.OnAddGroupOperationCompleted
+            End If
+            Me.InvokeAsync("AddGroup", New Object() {org, grp, pwd}, Me.AddGroupOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnAddGroupOperationCompleted(ByVal arg As Object)
+            If (Not (Me.AddGroupCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent AddGroupCompleted(Me, New AddGroupCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/UpdateVenue", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function UpdateVenue(ByVal vn As Venue) As String
+            ' vn is serialized into the request as it stands when Invoke runs. Changes the caller
+            ' makes to vn after the call has started are not sent.
+            Dim results() As Object = Me.Invoke("UpdateVenue", New Object() {vn})
+            Return CType(results(0),String)
+        End Function
+        
+        '''<remarks/>
+        Public Function BeginUpdateVenue(ByVal vn As Venue, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("UpdateVenue", New Object() {vn}, callback, asyncState)
+        End Function
+        
+        '''<remarks/>
+        Public Function EndUpdateVenue(ByVal asyncResult As System.IAsyncResult) As String
+            ' The String reply is whatever text the service returns. This proxy does not interpret
+            ' it as success or failure.
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),String)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub UpdateVenueAsync(ByVal vn As Venue)
+            Me.UpdateVenueAsync(vn, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub UpdateVenueAsync(ByVal vn As Venue, ByVal userState As Object)
+            If (Me.UpdateVenueOperationCompleted Is Nothing) Then
+                Me.UpdateVenueOperationCompleted = AddressOf Me.OnUpdateVenueOperationCompleted
+            End If
+            Me.InvokeAsync("UpdateVenue", New Object() {vn}, Me.UpdateVenueOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnUpdateVenueOperationCompleted(ByVal arg As Object)
+            If (Not (Me.UpdateVenueCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent UpdateVenueCompleted(Me, New UpdateVenueCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/AddVenue", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function AddVenue(ByVal vn As veninfo) As String
+            ' AddVenue takes a veninfo while UpdateVenue and NewTerminal take a Venue. The two
+            ' types are serialized as different schema types, so one cannot be passed in place of
+            ' the other.
+            Dim results() As Object = Me.Invoke("AddVenue", New Object() {vn})
+            Return CType(results(0),String)
+        End Function
+        
+        '''<remarks/>
+        Public Function BeginAddVenue(ByVal vn As veninfo, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("AddVenue", New Object() {vn}, callback, asyncState)
+        End Function
+        
+        '''<remarks/>
+        Public Function EndAddVenue(ByVal asyncResult As System.IAsyncResult) As String
+            ' The same rules as the other End methods apply: this call blocks until completion and
+            ' rethrows the server's exception.
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),String)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub AddVenueAsync(ByVal vn As veninfo)
+            Me.AddVenueAsync(vn, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub AddVenueAsync(ByVal vn As veninfo, ByVal userState As Object)
+            If (Me.AddVenueOperationCompleted Is Nothing) Then
+                Me.AddVenueOperationCompleted = AddressOf Me.OnAddVenueOperationCompleted
+            End If
+            Me.InvokeAsync("AddVenue", New Object() {vn}, Me.AddVenueOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnAddVenueOperationCompleted(ByVal arg As Object)
+            If (Not (Me.AddVenueCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent AddVenueCompleted(Me, New AddVenueCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/GetCommunity", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetCommunity(ByVal cmy As String) As Community
+            ' GetCommunity returns a Community object deserialized from the reply. It is a fresh
+            ' object on every call and is not shared with earlier results.
+            Dim results() As Object = Me.Invoke("GetCommunity", New Object() {cmy})
+            Return CType(results(0),Community)
+        End Function
+        
+        '''<remarks/>
+        Public Function BeginGetCommunity(ByVal cmy As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("GetCommunity", New Object() {cmy}, callback, asyncState)
+        End Function
+        
+        '''<remarks/>
+        Public Function EndGetCommunity(ByVal asyncResult As System.IAsyncResult) As Community
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),Community)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub GetCommunityAsync(ByVal cmy As String)
+            Me.GetCommunityAsync(cmy, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub GetCommunityAsync(ByVal cmy As String, ByVal userState As Object)
+            If (Me.GetCommunityOperationCompleted Is Nothing) Then
+                Me.GetCommunityOperationCompleted = AddressOf Me.OnGetCommunityOperationCompleted
+            End If
+            Me.InvokeAsync("GetCommunity", New Object() {cmy}, Me.GetCommunityOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnGetCommunityOperationCompleted(ByVal arg As Object)
+            If (Not (Me.GetCommunityCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent GetCommunityCompleted(Me, New GetCommunityCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/GetTrackMap", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetTrackMap() As TrkMap
+            ' New Object(-1) {} declares an upper bound of -1, giving a zero-length array. The
+            ' operation takes no parameters, and the request body carries only the empty wrapper
+            ' element.
+            Dim results() As Object = Me.Invoke("GetTrackMap", New Object(-1) {})
+            Return CType(results(0),TrkMap)
+        End Function
+        
+        '''<remarks/>
+        Public Function BeginGetTrackMap(ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("GetTrackMap", New Object(-1) {}, callback, asyncState)
+        End Function
+        
+        '''<remarks/>
+        Public Function EndGetTrackMap(ByVal asyncResult As System.IAsyncResult) As TrkMap
+            ' A Nothing reply yields a Nothing TrkMap, so check for it before reading any members.
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),TrkMap)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub GetTrackMapAsync()
+            Me.GetTrackMapAsync(Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub GetTrackMapAsync(ByVal userState As Object)
+            If (Me.GetTrackMapOperationCompleted Is Nothing) Then
+                Me.GetTrackMapOperationCompleted = AddressOf Me.OnGetTrackMapOperationCompleted
+            End If
+            Me.InvokeAsync("GetTrackMap", New Object(-1) {}, Me.GetTrackMapOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnGetTrackMapOperationCompleted(ByVal arg As Object)
+            If (Not (Me.GetTrackMapCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent GetTrackMapCompleted(Me, New GetTrackMapCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/NewTerminal", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function NewTerminal(ByVal vn As Venue) As Venue
+            ' vn is only serialized, never updated. Anything the service assigns to the terminal
+            ' comes back solely in the returned Venue, so callers must use the return value rather
+            ' than the object they passed.
+            Dim results() As Object = Me.Invoke("NewTerminal", New Object() {vn})
+            Return CType(results(0),Venue)
+        End Function
+        
+        '''<remarks/>
+        Public Function BeginNewTerminal(ByVal vn As Venue, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("NewTerminal", New Object() {vn}, callback, asyncState)
+        End Function
+        
+        '''<remarks/>
+        Public Function EndNewTerminal(ByVal asyncResult As System.IAsyncResult) As Venue
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),Venue)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub NewTerminalAsync(ByVal vn As Venue)
+            Me.NewTerminalAsync(vn, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub NewTerminalAsync(ByVal vn As Venue, ByVal userState As Object)
+            If (Me.NewTerminalOperationCompleted Is Nothing) Then
+                Me.NewTerminalOperationCompleted = AddressOf Me.OnNewTerminalOperationCompleted
+            End If
+            Me.InvokeAsync("NewTerminal", New Object() {vn}, Me.NewTerminalOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnNewTerminalOperationCompleted(ByVal arg As Object)
+            If (Not (Me.NewTerminalCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent NewTerminalCompleted(Me, New NewTerminalCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/SetAxsControl", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function SetAxsControl(ByVal d As String) As String
+            ' d is sent as a single string element. Any structure inside it is opaque to this
+            ' proxy and is not checked before sending.
+            Dim results() As Object = Me.Invoke("SetAxsControl", New Object() {d})
+            Return CType(results(0),String)
+        End Function
+        
+        '''<remarks/>
+        Public Function BeginSetAxsControl(ByVal d As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("SetAxsControl", New Object() {d}, callback, asyncState)
+        End Function
+        
+        '''<remarks/>
+        Public Function EndSetAxsControl(ByVal asyncResult As System.IAsyncResult) As String
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),String)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub SetAxsControlAsync(ByVal d As String)
+            Me.SetAxsControlAsync(d, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub SetAxsControlAsync(ByVal d As String, ByVal userState As Object)
+            If (Me.SetAxsControlOperationCompleted Is Nothing) Then
+                Me.SetAxsControlOperationCompleted = AddressOf Me.OnSetAxsControlOperationCompleted
+            End If
+            Me.InvokeAsync("SetAxsControl", New Object() {d}, Me.SetAxsControlOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnSetAxsControlOperationCompleted(ByVal arg As Object)
+            If (Not (Me.SetAxsControlCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent SetAxsControlCompleted(Me, New SetAxsControlCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/GetAxsControl", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetAxsControl() As AxsCtl
+            ' The reply is cast to AxsCtl. If the service returns a different type, the
+            ' XmlSerializer raises the error while reading the response, before this cast runs.
+            Dim results() As Object = Me.Invoke("GetAxsControl", New Object(-1) {})
+            Return CType(results(0),AxsCtl)
+        End Function
+        
+        '''<remarks/>
+        Public Function BeginGetAxsControl(ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("GetAxsControl", New Object(-1) {}, callback, asyncState)
+        End Function
+        
+        '''<remarks/>
+        Public Function EndGetAxsControl(ByVal asyncResult As System.IAsyncResult) As AxsCtl
+            ' The result is cast without a check. A Nothing reply comes back as Nothing.
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),AxsCtl)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub GetAxsControlAsync()
+            Me.GetAxsControlAsync(Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub GetAxsControlAsync(ByVal userState As Object)
+            If (Me.GetAxsControlOperationCompleted Is Nothing) Then
+                Me.GetAxsControlOperationCompleted = AddressOf Me.OnGetAxsControlOperationCompleted
+            End If
+            Me.InvokeAsync("GetAxsControl", New Object(-1) {}, Me.GetAxsControlOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnGetAxsControlOperationCompleted(ByVal arg As Object)
+            If (Not (Me.GetAxsControlCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent GetAxsControlCompleted(Me, New GetAxsControlCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/GetTracks", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetTracks(ByVal lid As Long) As Tracks
+            ' lid is sent as an xsd:long, so values above the Integer range travel intact.
+            Dim results() As Object = Me.Invoke("GetTracks", New Object() {lid})
+            Return CType(results(0),Tracks)
+        End Function
+        
+        '''<remarks/>
+        Public Function BeginGetTracks(ByVal lid As Long, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("GetTracks", New Object() {lid}, callback, asyncState)
+        End Function
+        
+        '''<remarks/>
+        Public Function EndGetTracks(ByVal asyncResult As System.IAsyncResult) As Tracks
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),Tracks)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub GetTracksAsync(ByVal lid As Long)
+            Me.GetTracksAsync(lid, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub GetTracksAsync(ByVal lid As Long, ByVal userState As Object)
+            If (Me.GetTracksOperationCompleted Is Nothing) Then
+                Me.GetTracksOperationCompleted = AddressOf Me.OnGetTracksOperationCompleted
+            End If
+            Me.InvokeAsync("GetTracks", New Object() {lid}, Me.GetTracksOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnGetTracksOperationCompleted(ByVal arg As Object)
+            If (Not (Me.GetTracksCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent GetTracksCompleted(Me, New GetTracksCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/GetRaces", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetRaces(ByVal tid As String) As Races
+            ' GetRaces and GetScratches both return a Races object, so one result type serves both
+            ' calls.
+            Dim results() As Object = Me.Invoke("GetRaces", New Object() {tid})
+            Return CType(results(0),Races)
+        End Function
+        
+        '''<remarks/>
+        Public Function BeginGetRaces(ByVal tid As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("GetRaces", New Object() {tid}, callback, asyncState)
+        End Function
+        
+        '''<remarks/>
+        Public Function EndGetRaces(ByVal asyncResult As System.IAsyncResult) As Races
+            ' One result slot only: results(0) is the return value, and this operation defines no
+            ' out parameters.
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),Races)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub GetRacesAsync(ByVal tid As String)
+            Me.GetRacesAsync(tid, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub GetRacesAsync(ByVal tid As String, ByVal userState As Object)
+            If (Me.GetRacesOperationCompleted Is Nothing) Then
+                Me.GetRacesOperationCompleted = AddressOf Me.OnGetRacesOperationCompleted
+            End If
+            Me.InvokeAsync("GetRaces", New Object() {tid}, Me.GetRacesOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnGetRacesOperationCompleted(ByVal arg As Object)
+            If (Not (Me.GetRacesCompletedEvent) Is Nothing) Then
+                ' Results, Error and Cancelled are copied straight from the proxy's own arguments.
+                ' A cancelled call still raises this event, with Cancelled set.
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent GetRacesCompleted(Me, New GetRacesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/GetScratches", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetScratches(ByVal tid As String, ByVal r1 As Integer, ByVal r2 As Integer) As Races
+            ' The order tid, r1, r2 is positional. Swapping r1 and r2 sends each value under the
+            ' other element's name without any error on this side.
+            Dim results() As Object = Me.Invoke("GetScratches", New Object() {tid, r1, r2})
+            Return CType(results(0),Races)
+        End Function
+        
+    End Class
+    
+End Namespace
