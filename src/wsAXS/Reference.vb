@@ -423,4 +423,12 @@ Namespace wsAXS
             End Get
         End Property
     End Class
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub GetAxsAxsCompletedEventHandler(ByVal sender As Object, ByVal e As GetAxsAxsCompletedEventArgs)
+    
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.3053")>  _
+    Public Delegate Sub GetHubCompletedEventHandler(ByVal sender As Object, ByVal e As GetHubCompletedEventArgs)
+    
 End Namespace
