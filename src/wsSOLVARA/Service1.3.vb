@@ -50,7 +50,7 @@ Namespace wsSOLVARA
         ''' use, each parameter name becomes the XML element name, so renaming a parameter changes
         ''' the request the service receives.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.wagerlink.example/notifyStopBetting", RequestNamespace:="http://gws.wagerlink.example/", ResponseNamespace:="http://gws.wagerlink.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/notifyStopBetting", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function notifyStopBetting(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal time As String) As String
             ' This blocks until the reply arrives. A SOAP fault is thrown as an exception, not
             ' returned as a string. results(0) holds the operation's return value.
@@ -104,7 +104,7 @@ Namespace wsSOLVARA
         ''' MTP goes on the wire as an integer and postTime as the caller's string unchanged.
         ''' Nothing here checks or formats either value.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.wagerlink.example/updateRaceTimes", RequestNamespace:="http://gws.wagerlink.example/", ResponseNamespace:="http://gws.wagerlink.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/updateRaceTimes", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function updateRaceTimes(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal MTP As Integer, ByVal postTime As String) As String
             ' The order ToteID, programName, race, MTP, postTime must match the method signature.
             ' Swapping the two Integer values would still serialize but would send race and MTP
@@ -153,7 +153,7 @@ Namespace wsSOLVARA
         ''' runner and status are sent as given. status is a free string, and the reply string is
         ''' the only sign of whether the service accepted it.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.wagerlink.example/notifyRunnerStatus", RequestNamespace:="http://gws.wagerlink.example/", ResponseNamespace:="http://gws.wagerlink.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/notifyRunnerStatus", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function notifyRunnerStatus(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal runner As Integer, ByVal status As String) As String
             ' race and runner are both Integer, so an order mistake here compiles and serializes
             ' without any warning.
@@ -195,7 +195,7 @@ Namespace wsSOLVARA
         ''' betType is passed through as a string. The service's reply string is returned unchanged
         ''' to the caller.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.wagerlink.example/notifyWillPays", RequestNamespace:="http://gws.wagerlink.example/", ResponseNamespace:="http://gws.wagerlink.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/notifyWillPays", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function notifyWillPays(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal betType As String) As String
             ' The four values bind by position to ToteID, programName, race, betType.
             Dim results() As Object = Me.Invoke("notifyWillPays", New Object() {ToteID, programName, race, betType})
@@ -236,7 +236,7 @@ Namespace wsSOLVARA
         ''' The reply body is deserialized into WaspFlags according to the XML serialization of that
         ''' type, so its shape must match what the service sends.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.wagerlink.example/GetFlags", RequestNamespace:="http://gws.wagerlink.example/", ResponseNamespace:="http://gws.wagerlink.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetFlags", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetFlags() As WaspFlags
             ' The operation has no parameters, so an empty array is sent rather than Nothing.
             Dim results() As Object = Me.Invoke("GetFlags", New Object(-1) {})
@@ -280,7 +280,7 @@ Namespace wsSOLVARA
         ''' <summary>
         ''' The parameter name x is sent as the element name, so renaming it changes the request.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.wagerlink.example/SetSkipCycleData", RequestNamespace:="http://gws.wagerlink.example/", ResponseNamespace:="http://gws.wagerlink.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/SetSkipCycleData", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function SetSkipCycleData(ByVal x As Boolean) As String
             ' The Boolean is boxed into the argument array and written as an XML boolean.
             Dim results() As Object = Me.Invoke("SetSkipCycleData", New Object() {x})
@@ -321,7 +321,7 @@ Namespace wsSOLVARA
         ''' The terminal list comes back as one string. Any structure inside it is left to the
         ''' caller to parse.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.wagerlink.example/GetTerminals", RequestNamespace:="http://gws.wagerlink.example/", ResponseNamespace:="http://gws.wagerlink.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetTerminals", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetTerminals() As String
             Dim results() As Object = Me.Invoke("GetTerminals", New Object(-1) {})
             Return CType(results(0),String)
@@ -359,7 +359,7 @@ Namespace wsSOLVARA
         ''' LoadTrackMap takes no arguments and returns the map as a single string, as the service
         ''' supplies it.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.wagerlink.example/LoadTrackMap", RequestNamespace:="http://gws.wagerlink.example/", ResponseNamespace:="http://gws.wagerlink.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/LoadTrackMap", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function LoadTrackMap() As String
             ' This blocks the calling thread for the whole round trip. From a UI thread, the form
             ' stops responding until the reply arrives.
@@ -397,7 +397,7 @@ Namespace wsSOLVARA
         ''' <summary>
         ''' LoadExr has no parameters. Its reply string is passed back unchanged.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.wagerlink.example/LoadExr", RequestNamespace:="http://gws.wagerlink.example/", ResponseNamespace:="http://gws.wagerlink.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/LoadExr", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function LoadExr() As String
             Dim results() As Object = Me.Invoke("LoadExr", New Object(-1) {})
             Return CType(results(0),String)
@@ -437,7 +437,7 @@ Namespace wsSOLVARA
         ''' <summary>
         ''' LoadPoolsList returns the pool list as one string with no parsing here.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.wagerlink.example/LoadPoolsList", RequestNamespace:="http://gws.wagerlink.example/", ResponseNamespace:="http://gws.wagerlink.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/LoadPoolsList", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function LoadPoolsList() As String
             Dim results() As Object = Me.Invoke("LoadPoolsList", New Object(-1) {})
             Return CType(results(0),String)
@@ -479,7 +479,7 @@ Namespace wsSOLVARA
         ''' operation's element names follow its own parameter names, so case must not be made
         ''' consistent across methods without matching the service.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.wagerlink.example/ResetCommunity", RequestNamespace:="http://gws.wagerlink.example/", ResponseNamespace:="http://gws.wagerlink.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/ResetCommunity", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function ResetCommunity(ByVal toteID As String) As String
             ' This blocks until the service answers the reset. The string returned is the
             ' service's reply as sent.
@@ -527,7 +527,7 @@ Namespace wsSOLVARA
         ''' The parameter is named tid, so the request element is tid. Renaming it to match
         ''' ResetCommunity would change the message the service receives.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.wagerlink.example/ResetProgram", RequestNamespace:="http://gws.wagerlink.example/", ResponseNamespace:="http://gws.wagerlink.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/ResetProgram", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function ResetProgram(ByVal tid As String) As String
             ' This blocks until the service replies to the program reset. Faults are thrown, not
             ' returned.

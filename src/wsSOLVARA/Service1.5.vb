@@ -69,7 +69,7 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/SetTaxRate", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/SetTaxRate", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function SetTaxRate(ByVal org As String, ByVal exx As Double) As String
             ' Invoke blocks the calling thread for the whole round trip. It throws SoapException
             ' when the service returns a fault and WebException when the request cannot be
@@ -119,7 +119,7 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/SendMessage", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/SendMessage", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function SendMessage(ByVal lid As Long, ByVal org As String, ByVal grp As String, ByVal txt As String) As String
             ' The argument order lid, org, grp, txt must match the operation's parameter order,
             ' because the values are matched to the wrapped element's children by position. lid
@@ -162,7 +162,7 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/AddGroup", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/AddGroup", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function AddGroup(ByVal org As String, ByVal grp As String, ByVal pwd As String) As String
             ' org, grp and pwd are positional. Swapping two of these strings still serializes
             ' without error but sends the values under the wrong element names.
@@ -202,7 +202,7 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/UpdateVenue", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/UpdateVenue", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function UpdateVenue(ByVal vn As Venue) As String
             ' vn is serialized into the request as it stands when Invoke runs. Changes the caller
             ' makes to vn after the call has started are not sent.
@@ -244,7 +244,7 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/AddVenue", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/AddVenue", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function AddVenue(ByVal vn As veninfo) As String
             ' AddVenue takes a veninfo while UpdateVenue and NewTerminal take a Venue. The two
             ' types are serialized as different schema types, so one cannot be passed in place of
@@ -287,7 +287,7 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/GetCommunity", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetCommunity", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetCommunity(ByVal cmy As String) As Community
             ' GetCommunity returns a Community object deserialized from the reply. It is a fresh
             ' object on every call and is not shared with earlier results.
@@ -327,7 +327,7 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/GetTrackMap", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetTrackMap", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetTrackMap() As TrkMap
             ' New Object(-1) {} declares an upper bound of -1, giving a zero-length array. The
             ' operation takes no parameters, and the request body carries only the empty wrapper
@@ -369,7 +369,7 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/NewTerminal", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/NewTerminal", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function NewTerminal(ByVal vn As Venue) As Venue
             ' vn is only serialized, never updated. Anything the service assigns to the terminal
             ' comes back solely in the returned Venue, so callers must use the return value rather
@@ -410,7 +410,7 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/SetAxsControl", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/SetAxsControl", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function SetAxsControl(ByVal d As String) As String
             ' d is sent as a single string element. Any structure inside it is opaque to this
             ' proxy and is not checked before sending.
@@ -450,7 +450,7 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/GetAxsControl", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetAxsControl", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetAxsControl() As AxsCtl
             ' The reply is cast to AxsCtl. If the service returns a different type, the
             ' XmlSerializer raises the error while reading the response, before this cast runs.
@@ -491,7 +491,7 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/GetTracks", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetTracks", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetTracks(ByVal lid As Long) As Tracks
             ' lid is sent as an xsd:long, so values above the Integer range travel intact.
             Dim results() As Object = Me.Invoke("GetTracks", New Object() {lid})
@@ -530,7 +530,7 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/GetRaces", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetRaces", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetRaces(ByVal tid As String) As Races
             ' GetRaces and GetScratches both return a Races object, so one result type serves both
             ' calls.
@@ -574,7 +574,7 @@ Namespace wsSOLVARA
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.example/GetScratches", RequestNamespace:="http://gws.galvatec.example/", ResponseNamespace:="http://gws.galvatec.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetScratches", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetScratches(ByVal tid As String, ByVal r1 As Integer, ByVal r2 As Integer) As Races
             ' The order tid, r1, r2 is positional. Swapping r1 and r2 sends each value under the
             ' other element's name without any error on this side.

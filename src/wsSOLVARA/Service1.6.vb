@@ -70,7 +70,7 @@ Namespace wsSOLVARA
         ''' parameters or changing a type changes the message the service receives, so these must
         ''' stay in step with the service contract.
         ''' </summary>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.racingdata.example/GetRunners", RequestNamespace:="http://gws.racingdata.example/", ResponseNamespace:="http://gws.racingdata.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetRunners", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetRunners(ByVal tid As String, ByVal rac As Integer) As Runners
             ' Invoke finds the SOAP description by the method name given, so this string must
             ' equal the name of a method of this class that carries the SOAP attribute. The array
@@ -111,7 +111,7 @@ Namespace wsSOLVARA
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.racingdata.example/GetRunner", RequestNamespace:="http://gws.racingdata.example/", ResponseNamespace:="http://gws.racingdata.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetRunner", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetRunner(ByVal tid As String, ByVal rac As Integer, ByVal pst As Integer) As String
             ' Unlike GetRunners, which returns a Runners object, this operation returns a plain
             ' String. Any structure in that string is left to the caller to parse.
@@ -146,7 +146,7 @@ Namespace wsSOLVARA
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.racingdata.example/GetTote", RequestNamespace:="http://gws.racingdata.example/", ResponseNamespace:="http://gws.racingdata.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetTote", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetTote(ByVal tid As String) As Tote
             Dim results() As Object = Me.Invoke("GetTote", New Object() {tid})
             ' Tote is the deserialized response object. Each call returns a new instance, so
@@ -181,7 +181,7 @@ Namespace wsSOLVARA
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.racingdata.example/GetTerminalRecord", RequestNamespace:="http://gws.racingdata.example/", ResponseNamespace:="http://gws.racingdata.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetTerminalRecord", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetTerminalRecord(ByVal lid As Long) As Terminal
             ' lid is sent as a 64-bit integer. Values above Integer.MaxValue, e.g. 3000000000,
             ' therefore travel intact.
@@ -216,7 +216,7 @@ Namespace wsSOLVARA
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.racingdata.example/GetPools", RequestNamespace:="http://gws.racingdata.example/", ResponseNamespace:="http://gws.racingdata.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetPools", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetPools() As Pools
             ' New Object(-1) {} has upper bound -1 and therefore zero elements. This matches an
             ' operation that takes no parameters, so the request wrapper element carries no
@@ -254,7 +254,7 @@ Namespace wsSOLVARA
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.racingdata.example/GetJobRecord", RequestNamespace:="http://gws.racingdata.example/", ResponseNamespace:="http://gws.racingdata.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetJobRecord", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetJobRecord(ByVal lid As Long) As JobInfo
             Dim results() As Object = Me.Invoke("GetJobRecord", New Object() {lid})
             ' The JobInfo returned reflects the record at the time of the call. A later
@@ -289,7 +289,7 @@ Namespace wsSOLVARA
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.racingdata.example/ClearJobRecord", RequestNamespace:="http://gws.racingdata.example/", ResponseNamespace:="http://gws.racingdata.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/ClearJobRecord", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function ClearJobRecord(ByVal lid As Long) As String
             Dim results() As Object = Me.Invoke("ClearJobRecord", New Object() {lid})
             Return CType(results(0),String)
@@ -322,7 +322,7 @@ Namespace wsSOLVARA
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.racingdata.example/SetTerminalFlag", RequestNamespace:="http://gws.racingdata.example/", ResponseNamespace:="http://gws.racingdata.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/SetTerminalFlag", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function SetTerminalFlag(ByVal lid As Long, ByVal n As Integer) As String
             Dim results() As Object = Me.Invoke("SetTerminalFlag", New Object() {lid, n})
             Return CType(results(0),String)
@@ -355,7 +355,7 @@ Namespace wsSOLVARA
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.racingdata.example/SetCash", RequestNamespace:="http://gws.racingdata.example/", ResponseNamespace:="http://gws.racingdata.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/SetCash", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function SetCash(ByVal lid As Long, ByVal cash As Double) As String
             ' cash travels as a binary double. A value such as 0.1 therefore arrives as the
             ' nearest double and not as exactly one tenth, and any rounding to whole units must
@@ -391,7 +391,7 @@ Namespace wsSOLVARA
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.racingdata.example/GetCmyRecord", RequestNamespace:="http://gws.racingdata.example/", ResponseNamespace:="http://gws.racingdata.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetCmyRecord", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetCmyRecord() As System.Data.DataSet
             ' The response carries both schema and data, so the DataSet is rebuilt on each call.
             ' Its tables and columns are set by the service and not by this class, so callers
@@ -427,7 +427,7 @@ Namespace wsSOLVARA
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.racingdata.example/GetOrgRecord", RequestNamespace:="http://gws.racingdata.example/", ResponseNamespace:="http://gws.racingdata.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetOrgRecord", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetOrgRecord(ByVal org As String) As System.Data.DataSet
             ' org is sent as given. Nothing is passed in Option Strict Off code and goes out as a
             ' missing or nil element rather than an empty string.
@@ -462,7 +462,7 @@ Namespace wsSOLVARA
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.racingdata.example/GetVideoList", RequestNamespace:="http://gws.racingdata.example/", ResponseNamespace:="http://gws.racingdata.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetVideoList", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetVideoList() As VideoList
             ' This operation takes no parameters, so every call asks for the same full list.
             ' Filtering, if any is needed, is left to the caller.
@@ -497,7 +497,7 @@ Namespace wsSOLVARA
             End If
         End Sub
         
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.racingdata.example/GetFilePath", RequestNamespace:="http://gws.racingdata.example/", ResponseNamespace:="http://gws.racingdata.example/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetFilePath", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function GetFilePath(ByVal ext As String, ByVal tid As String, ByVal dat As String, ByVal rac As Integer) As FilePath
             ' The four values must stay in the order ext, tid, dat, rac. dat is a String and goes
             ' out as plain text with no date formatting applied here, so the caller must supply it
