@@ -310,10 +310,9 @@ Partial Public Class TermComsMain
                 aVal = Double.Parse(txtRfd.Text)
                 If aVal > 0 Then aTrx.rfd = aVal
             End If
-            ' The change is stamped with the local date and time. The "hh" pattern is a 12-hour
-            ' clock with no AM/PM marker, so 14:30 is stored as 02:30.
+            ' The change is stamped with the local date and time, on a 24-hour clock.
             aTrx.cdt = Today.ToString("yyyy-MM-dd")
-            aTrx.ctm = TimeOfDay.ToString("hh:mm")
+            aTrx.ctm = TimeOfDay.ToString("HH:mm")
             aTrx.flg = tx.trx(stx).flg
             aTrx.ldx = tx.trx(stx).lid
             aTrx.vns = tx.trx(stx).ven
