@@ -168,7 +168,7 @@ Public Class TermComsPrint
 
     Private Function Currency() As String
         If InLocale Then Return exc
-        Return "BASE"
+        Return "US$"
     End Function
 
     Private Sub Heading(ByVal title As String, ByVal withDates As Boolean, ByVal cur As String)

@@ -168,7 +168,7 @@ Public Class Hub
         Dim rows As New List(Of venuestatusinfo)
         For Each v As veninfo In Venues(org, grp)
             Dim ws = Wagers(v.lid, "", "", "", dat).ToList
-            Dim value = Function(f As Integer) ws.Where(Function(t) f = 0 Or t.flg = f).Sum(Function(t) t.dol * exr)
+            Dim value = Function(f As Integer) ws.Where(Function(t) f = 0 Or t.flg = f).Sum(Function(t) Math.Round(t.dol * exr, 2))
             rows.Add(New venuestatusinfo With {.lid = v.lid, .ven = v.ven, .bal = v.bal, .csh = v.csh, .cnt = ws.Count, .tot = value(0),
                 .cna = ws.Where(Function(t) t.flg = 1).Count, .act = value(1), .cnr = ws.Where(Function(t) t.flg = 2).Count, .res = value(2),
                 .cns = ws.Where(Function(t) t.flg = 3).Count, .sld = value(3)})
