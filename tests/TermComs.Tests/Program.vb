@@ -80,7 +80,9 @@ Friend Module Program
         If Not ar.AsyncWaitHandle.WaitOne(120000) Then Throw New TimeoutException("the program did not come back")
         Main.EndInvoke(ar)
         SyncLock replies
-            Assert.Equal(0, replies.Count)
+            Dim unused As Integer = replies.Count
+            replies.Clear()
+            Assert.Equal(0, unused)
         End SyncLock
     End Sub
 
