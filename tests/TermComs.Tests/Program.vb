@@ -19,7 +19,10 @@ Friend Module Program
     Friend Sub Start()
         If Main IsNot Nothing Then Exit Sub
         NewHub()
+        Dim queued As Object()() = replies.ToArray
+        replies.Clear()
         Answer("IOM/SOLVARA/WRONG") : Answer() : Answer("IOM/NONE/X") : Answer() : Answer("T")
+        Array.ForEach(queued, AddressOf replies.Enqueue)
         Dim ui As New Thread(Sub()
                                  Dim tm As New Windows.Forms.Timer With {.Interval = 50}
                                  AddHandler tm.Tick, AddressOf Tick
@@ -37,7 +40,7 @@ Friend Module Program
     End Sub
 
     ''' <summary>A fresh hub, from hub.xml, on a new port; the web proxy points at it.</summary>
-    Friend Sub NewHub()
+    Friend Function NewHub() As Integer
         Dim probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
         probe.Start()
         Dim port As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
@@ -56,7 +59,8 @@ Friend Module Program
             End Try
         Next
         WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & port)
-    End Sub
+        Return port
+    End Function
 
     ''' <summary>Queues the reply to the next dialog: its text, its button (Ok or Cancel), the dates picked on its calendar.</summary>
     Friend Sub Answer(Optional ByVal text As String = Nothing, Optional ByVal ok As Boolean = True, Optional ByVal dates() As Date = Nothing)
@@ -92,10 +96,14 @@ Friend Module Program
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>A private field of the main form: pnt, the reports, or rst, the race result window.</summary>
+    Friend Function Field(Of T)(ByVal name As String) As T
+        Return CType(GetType(TermComsMain).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Main), T)
+    End Function
+
     ''' <summary>The lines the last report laid out, cells joined by " | ".</summary>
     Friend Function Report() As List(Of String)
-        Dim pnt As TermComsPrint = CType(GetType(TermComsMain).GetField("pnt", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Main), TermComsPrint)
-        Return pnt.lines.Select(Function(l) String.Join(" | ", l.cells)).ToList
+        Return Field(Of TermComsPrint)("pnt").lines.Select(Function(l) String.Join(" | ", l.cells)).ToList
     End Function
 
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
