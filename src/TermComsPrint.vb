@@ -195,7 +195,7 @@ Public Class TermComsPrint
         Else
             Using dlg As New PrintPreviewDialog
                 dlg.Document = doc
-                dlg.WindowState = FormWindowState.Maximized
+                dlg.Size = New Size(900, 980)
                 dlg.ShowDialog()
             End Using
         End If

@@ -20,6 +20,7 @@ Public Class rosCalendar
 
     Public Sub New()
         Size = New Size(392, 384)
+        Font = New Font("Arial", 8.25!)
         BackColor = Color.White
         lblMsg.SetBounds(0, 0, 392, 48)
         lblMsg.TextAlign = ContentAlignment.MiddleCenter

@@ -49,8 +49,13 @@ Public Class EndTests
         Using p As Process = Launch()
             Shell("xdotool", "mousemove 400 526 click 1 type T")
             Shell("xdotool", "key Return")
-            Dim window As String = Shell("xdotool", "search --sync --onlyvisible --name ""WASP Community:-SOLVARA""").Trim.Split(CChar(vbLf)).Last
-            Dim place() As String = Shell("xdotool", "getwindowgeometry --shell " & window).Split(CChar(vbLf))
+            Dim window As String = ""
+            For i As Integer = 1 To 100
+                window = Shell("xdotool", "search --onlyvisible --name ""WASP Community:-SOLVARA""").Trim
+                If window <> "" Then Exit For
+                Threading.Thread.Sleep(200)
+            Next
+            Dim place() As String = Shell("xdotool", "getwindowgeometry --shell " & window.Split(CChar(vbLf)).Last).Split(CChar(vbLf))
             ' Close is the top right button, whatever scale Mono lays the form out at.
             Dim x As Integer = CInt(place(1).Substring(2)) + CInt(CInt(place(3).Substring(6)) * 0.88), y As Integer = CInt(place(2).Substring(2)) + 35
             Assert.False(p.HasExited)
