@@ -63,10 +63,10 @@ Public Class TermComsPrint
             Add(f8b, sumStops, "Date", "Count", "Stakes", "Payouts", "Average")
             For cnt As Integer = 0 To r.nvn - 1
                 With r.trx(cnt)
-                    Add(f8r, sumStops, .dat, .cnt.ToString, EditDouble(.amt.ToString), EditDouble(.pay.ToString), EditDouble(.avg.ToString))
+                    SummaryRow(f8r, .dat, .cnt, .amt, .pay, .avg.ToString)
                 End With
             Next
-            Add(f8b, sumStops, "TOTALS", r.cnt.ToString, EditDouble(r.amt.ToString), EditDouble(r.pay.ToString), EditDouble(r.avg.ToString))
+            SummaryRow(f8b, "TOTALS", r.cnt, r.amt, r.pay, r.avg.ToString)
             Preview()
         Catch ex As Exception
             ans = qa.Answer("DATE SUMMARY||REPORT FAILED||" & ex.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
@@ -108,19 +108,19 @@ Public Class TermComsPrint
             Add(f8b, sumStops, "By sport", "Count", "Stakes", "Payouts", "Average")
             For cnt As Integer = 0 To r.cspt - 1
                 With r.spt(cnt)
-                    Add(f8r, sumStops, GetSport(.spt), .cnt.ToString, EditDouble(.amt.ToString), EditDouble(.pay.ToString), EditDouble(.avg.ToString))
+                    SummaryRow(f8r, GetSport(.spt), .cnt, .amt, .pay, .avg.ToString)
                 End With
             Next
             Add(f8b, sumStops, "By pool", "Count", "Stakes", "Payouts", "Average")
             For cnt As Integer = 0 To r.ctps - 1
                 With r.tps(cnt)
-                    Add(f8r, sumStops, .tps, .cnt.ToString, EditDouble(.amt.ToString), EditDouble(.pay.ToString), EditDouble(.avg.ToString))
+                    SummaryRow(f8r, .tps, .cnt, .amt, .pay, .avg.ToString)
                 End With
             Next
             Add(f8b, sumStops, "By track", "Count", "Stakes", "Payouts", "Average")
             For cnt As Integer = 0 To r.ctid - 1
                 With r.tid(cnt)
-                    Add(f8r, sumStops, .tid, .cnt.ToString, EditDouble(.amt.ToString), EditDouble(.pay.ToString), EditDouble(.avg.ToString))
+                    SummaryRow(f8r, .tid, .cnt, .amt, .pay, .avg.ToString)
                 End With
             Next
             Preview()
@@ -137,10 +137,10 @@ Public Class TermComsPrint
             Add(f8b, sumStops, "Venue", "Count", "Stakes", "Payouts", "Average")
             For cnt As Integer = 0 To r.nvn - 1
                 With r.trx(cnt)
-                    Add(f8r, sumStops, .ven, .cnt.ToString, EditDouble(.amt.ToString), EditDouble(.pay.ToString), EditDouble(.avg.ToString))
+                    SummaryRow(f8r, .ven, .cnt, .amt, .pay, .avg.ToString)
                 End With
             Next
-            Add(f8b, sumStops, "TOTALS", r.cnt.ToString, EditDouble(r.amt.ToString), EditDouble(r.pay.ToString), EditDouble(r.avg.ToString))
+            SummaryRow(f8b, "TOTALS", r.cnt, r.amt, r.pay, r.avg.ToString)
             Preview()
         Catch ex As Exception
             ans = qa.Answer("VENUE SUMMARY||REPORT FAILED||" & ex.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
@@ -158,6 +158,10 @@ Public Class TermComsPrint
             End With
         Next
         Add(f8b, trxStops, "TOTALS", r.ntx.ToString & " wagers", "", "", "", "", "", EditDouble(amt.ToString), EditDouble(pay.ToString), EditDouble(rfd.ToString))
+    End Sub
+
+    Private Sub SummaryRow(ByVal fnt As Font, ByVal name As String, ByVal cnt As Integer, ByVal amt As Double, ByVal pay As Double, ByVal avg As String)
+        Add(fnt, sumStops, name, cnt.ToString, EditDouble(amt.ToString), EditDouble(pay.ToString), EditDouble(avg))
     End Sub
 
     Private Function Replied(ByVal title As String, ByVal exm As String) As Boolean

@@ -94,13 +94,14 @@ Public Module HubProgram
         Return serializers(key)
     End Function
 
-    ''' <summary>A value for the log: text as it is, a message class by its exm and its counts.</summary>
+    ''' <summary>A value for the log: text and numbers as they are, a message class by its exm, ids, counts and flags.</summary>
     Private Function Show(ByVal v As Object) As String
         If v Is Nothing Then Return "Nothing"
-        Dim exm As PropertyInfo = v.GetType.GetProperty("exm")
-        If exm Is Nothing Then Return v.ToString
-        Dim counts = From p In v.GetType.GetProperties Where p.PropertyType Is GetType(Integer) Select p.Name & "=" & p.GetValue(v).ToString
-        Return v.GetType.Name & " " & CStr(exm.GetValue(v)) & " " & String.Join(" ", counts)
+        If TypeOf v Is String Or v.GetType.IsPrimitive Then Return v.ToString
+        Dim shown = From p In v.GetType.GetProperties
+                    Where p.Name = "exm" Or p.Name = "ser" Or p.PropertyType Is GetType(Integer) Or p.PropertyType Is GetType(Long) Or p.PropertyType Is GetType(Boolean)
+                    Select p.Name & "=" & CStr(p.GetValue(v))
+        Return v.GetType.Name & " " & String.Join(" ", shown)
     End Function
 
     Private Sub Fault(ByVal ctx As HttpListenerContext, ByVal code As String, ByVal text As String)
