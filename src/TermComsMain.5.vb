@@ -93,11 +93,11 @@ Partial Public Class TermComsMain
                     cy.org(odx).exx = CSng(aVal2)
                     DisplayRates()
                 Else
-                    ans = qa.Answer("||BASE EXCHANGE RATE|NOT CHANGED||EX:-|" + result, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
+                    ans = qa.Answer("||TAX FACTOR|NOT CHANGED||EX:-|" + result, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
                 End If
             End If
         Catch else1 As Exception
-            ans = qa.Answer("||BASE EXCHANGE RATE|NOT CHANGED||EX:-|" + else1.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
+            ans = qa.Answer("||TAX FACTOR|NOT CHANGED||EX:-|" + else1.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
         End Try
     End Sub
     Private Sub SetHeader()

@@ -175,14 +175,14 @@ Public Class CommunityTests
                 Main.btnPotsRate.PerformClick()
                 Main.btnBaseRate.PerformClick()
                 Main.btnTaxRate.PerformClick()
-                Main.btnBaseRate.PerformClick()
+                Main.btnTaxRate.PerformClick()
                 texts.AddRange({Main.btnPotsRate.Text, Main.btnBaseRate.Text, Main.btnTaxRate.Text})
                 Main.btnCmy.PerformClick()
                 Choose(Main.lstOrg, "Ramsey Tote")
                 texts.AddRange({Main.btnPotsRate.Text, Main.btnBaseRate.Text, Main.btnTaxRate.Text})
             End Sub)
         Assert.Equal({"Pots 0.85000", "Base 0.80000", "Tax 0.06000", "Pots 0.85000", "Base 0.80000", "Tax 0.06000"}, texts)
-        Assert.StartsWith("||BASE EXCHANGE RATE|NOT CHANGED||EX:-|", Seen(4))
+        Assert.StartsWith("||TAX FACTOR|NOT CHANGED||EX:-|", Seen(4))
     End Sub
 
     <Fact>
