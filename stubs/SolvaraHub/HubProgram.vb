@@ -110,7 +110,6 @@ Public Module HubProgram
         Send(ctx, 500, Encoding.UTF8.GetBytes(x))
     End Sub
 
-
     Private Sub Send(ByVal ctx As HttpListenerContext, ByVal status As Integer, ByVal data() As Byte)
         ctx.Response.StatusCode = status
         ctx.Response.ContentType = "text/xml; charset=utf-8"
