@@ -17,7 +17,7 @@ Public Class TermComsPrint
         Dim cells() As String
     End Structure
 
-    Private ReadOnly trxStops() As Integer = {0, 75, 140, 230, 330, 365, 405, 480, 545, 610, 675}
+    Private ReadOnly trxStops() As Integer = {0, 65, 117, 192, 287, 317, 347, 402, 452, 502, 552}
     Private ReadOnly sumStops() As Integer = {0, 200, 290, 400, 510}
 
     Public Sub printTransactions()
@@ -37,7 +37,7 @@ Public Class TermComsPrint
             Dim r As wsSOLVARA.VenueStatus = wsd.GetVenueStatus(Today.ToString("yyyy-MM-dd"), org, grp, exr)
             If Not Replied("VENUE LIST", r.exm) Then Exit Sub
             Heading("VENUE LIST " & Today.ToString("yyyy-MM-dd"), False, exc)
-            Dim stops() As Integer = {0, 60, 170, 240, 310, 380, 425, 465, 535, 575, 645, 685}
+            Dim stops() As Integer = {0, 50, 160, 215, 265, 315, 355, 385, 435, 465, 520, 550}
             Add(f8b, stops, "Id", "Venue", "Balance", "Cash", "Total", "Count", "Act", "Active", "Res", "Resolved", "Set", "Settled")
             Dim t(9) As Double
             For cnt As Integer = 0 To r.nvn - 1
@@ -193,6 +193,8 @@ Public Class TermComsPrint
     End Sub
 
     Private Sub Preview()
+        ' A new document each time: Mono's preview keeps the print controller it finds on a document.
+        doc = New PrintDocument
         doc.DocumentName = lines(0).cells(0)
         If NoPreview Then
             doc.Print()

@@ -111,7 +111,10 @@ Friend Module Program
             If TypeOf f Is TermComsMain Then Main = CType(f, TermComsMain)
             If Not f.Visible Then Continue For
             If TypeOf f Is PrintPreviewDialog Then
-                Seen.Add("PREVIEW " & CType(f, PrintPreviewDialog).Document.DocumentName)
+                Dim ppc As PrintPreviewControl = CType(f, PrintPreviewDialog).PrintPreviewControl
+                ppc.Refresh()
+                Dim pages() As Printing.PreviewPageInfo = CType(GetType(PrintPreviewControl).GetField("page_infos", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(ppc), Printing.PreviewPageInfo())
+                Seen.Add("PREVIEW " & ppc.Document.DocumentName & " " & If(pages Is Nothing, 0, pages.Length) & " PAGES")
                 f.Close()
                 Continue For
             End If

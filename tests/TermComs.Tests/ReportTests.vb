@@ -1,4 +1,4 @@
-''' <summary>Jobs 15 to 21: the six reports, each after its date dialog, in a print preview.</summary>
+''' <summary>Jobs 15 to 21: the six reports, each after its date dialog, in a print preview that shows its page.</summary>
 Public Class ReportTests
     Private ReadOnly range() As Date = {#12/1/2026#, #12/3/2026#}
 
@@ -8,14 +8,14 @@ Public Class ReportTests
                 Choose(Main.lstOrg, "Douglas Bets")
                 button().PerformClick()
             End Sub)
-        Assert.StartsWith("PREVIEW ", Seen.Last)
+        Assert.Matches("^PREVIEW .* 1 PAGES$", Seen.Last)
         Return Report()
     End Function
 
     <Fact>
     Public Sub TransactionsListEachWagerAndTheTotals()
         Dim r As List(Of String) = Run(Function() Main.btnTransactions)
-        Assert.Equal({"CALENDAR Transactions", "PREVIEW TRANSACTIONS"}, Seen)
+        Assert.Equal({"CALENDAR Transactions", "PREVIEW TRANSACTIONS 1 PAGES"}, Seen)
         Assert.Equal({"TRANSACTIONS", "Community | SOLVARA", "Organisation | Douglas Bets", "Group | ", "Venue | ", "Dates | 2026-12-01 to 2026-12-03", "Currency | GBP"}, r.Take(7))
         Assert.Contains("2026-12-01 | S100202 | Harbour Inn | Wheeling Downs | 1 | PLC | 5 | 15.80 | 64.29 | 0.00 | Won", r)
         Assert.Equal("TOTALS | 12 wagers |  |  |  |  |  | 168.27 | 128.64 | 0.00", r.Last)
@@ -42,6 +42,7 @@ Public Class ReportTests
                 Main.btnDateSummary.PerformClick()
             End Sub)
         r = Report()
+        Assert.Equal("PREVIEW DATE SUMMARY 1 PAGES", Seen.Last)
         Assert.Equal(Color.Red, red)
         Assert.Contains("Currency | US$", r)
         Assert.Equal("TOTALS | 12 | 213.00 | 162.83 | 17.75", r.Last)
@@ -61,6 +62,7 @@ Public Class ReportTests
                 Main.btnCashReport.PerformClick()
             End Sub)
         Dim r As List(Of String) = Report()
+        Assert.Equal("PREVIEW CASH REPORT 1 PAGES", Seen.Last)
         Assert.Contains("2026-12-02 | S100211 | Sea Terminal | Belmont Park | 2 | PLC | 4 | 3.95 | 0.00 | 0.00 | Lost", r)
         Assert.Equal({"Wagers | 2", "Stakes | 5.53", "Payouts | 6.77", "Refunds | 0.00", "Net | -1.24"}, r.Skip(r.Count - 5))
     End Sub
