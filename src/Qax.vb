@@ -98,8 +98,13 @@ Public Class Qax
 
 
         ' ShowDialog blocks until a handler calls Frm.Close. RetValue is read after that handler
-        ' returns, so setting it after Close still counts.
+        ' returns, so setting it after Close still counts. A form closed by the system, not by a
+        ' button, answers False.
+        RetValue = False
         Frm.ShowDialog()
+        ' The shared controls are taken out before the form is disposed, so the next form gets them.
+        Frm.Controls.Clear()
+        Frm.Dispose()
         Return RetValue
 
 
@@ -146,6 +151,7 @@ Public Class Qax
                 ' Each date dialog gets a new calendar, so only this instance carries the date
                 ' handlers. sDate and eDate change only when it raises its events and otherwise
                 ' keep earlier values.
+                cal.Dispose()
                 cal = New RosCalendar.rosCalendar
                 cal.Visible = True
                 cal.oneDate = True
@@ -156,6 +162,7 @@ Public Class Qax
                 Buttons2.Text = "Cancel"
                 txtIn.Visible = False
                 txtOut.Visible = False
+                cal.Dispose()
                 cal = New RosCalendar.rosCalendar
                 cal.Visible = True
                 cal.twoDates = True

@@ -62,8 +62,8 @@ Friend Module Program
         Return port
     End Function
 
-    ''' <summary>Queues the reply to the next dialog: its text, its button (Ok or Cancel), the dates picked on its calendar.</summary>
-    Friend Sub Answer(Optional ByVal text As String = Nothing, Optional ByVal ok As Boolean = True, Optional ByVal dates() As Date = Nothing)
+    ''' <summary>Queues the reply to the next dialog: its text, its button (Ok or Cancel; Nothing closes it as the system does), the dates picked on its calendar.</summary>
+    Friend Sub Answer(Optional ByVal text As String = Nothing, Optional ByVal ok As Boolean? = True, Optional ByVal dates() As Date = Nothing)
         SyncLock replies
             replies.Enqueue(New Object() {text, ok, dates})
         End SyncLock
@@ -137,7 +137,7 @@ Friend Module Program
                     GetType(MonthCalendar).GetMethod("OnDateSelected", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mc, {New DateRangeEventArgs(d, d)})
                 Next
             End If
-            CType(f.Controls(If(CBool(r(1)), "Buttons1", "Buttons2")), Button).PerformClick()
+            If r(1) Is Nothing Then f.Close() Else CType(f.Controls(If(CBool(r(1)), "Buttons1", "Buttons2")), Button).PerformClick()
         Next
     End Sub
 End Module

@@ -40,18 +40,21 @@ Public Class RulesTests
 
     <Fact>
     Public Sub TextPresetsReturnTheTypedTextAndTheButtonPressed()
-        Dim yes, no As Boolean, texts As New List(Of String)
+        Dim yes, no, closed As Boolean, texts As New List(Of String)
         Answer("  Harbour  ")
+        Answer(ok:=Nothing)
         Answer("secret", ok:=False)
         Act(Sub()
                 yes = qa.Answer("a|b\c", Qax.Presets.textOKCancel)
                 texts.Add(qa.TextOut)
+                closed = qa.Answer("reset?", Qax.Presets.yesNo)
                 no = qa.Answer("password", Qax.Presets.LoginOK)
                 texts.Add(qa.TextOut)
             End Sub)
         Assert.True(yes)
+        Assert.False(closed)
         Assert.False(no)
         Assert.Equal({"Harbour", "secret"}, texts)
-        Assert.Equal({"a|b" & vbTab & "c", "password"}, Seen)
+        Assert.Equal({"a|b" & vbTab & "c", "reset?", "password"}, Seen)
     End Sub
 End Class
