@@ -211,6 +211,9 @@ Partial Public Class TermComsMain
         sig = txtSigx.Text.Trim()
         If txtRacx.Text.Trim = "" Then
             rac = 0
+        ElseIf Not IsNumeric(txtRacx.Text) Then
+            ans = qa.Answer("FIND BETS||RACE " + txtRacx.Text + "|IS NOT A NUMBER", Qax.Presets.onlyOK, "", 0, 0, 408, 496)
+            Exit Sub
         Else
             rac = CInt(txtRacx.Text)
         End If
@@ -258,7 +261,8 @@ Partial Public Class TermComsMain
     Private Sub GetRaceResult()
         Try
             ' The mode flips before the server is asked, so each press alternates between showing
-            ' and hiding the result window. The button colour marks the current mode.
+            ' and hiding the result window. The button colour marks the current mode, and a result
+            ' that is not shown turns the mode back off.
             InResultMode = Not InResultMode
             If InResultMode Then
                 btnResult.BackColor = System.Drawing.Color.RosyBrown
@@ -267,6 +271,7 @@ Partial Public Class TermComsMain
                 ' first.
                 aResult = wsd.GetRaceResult(tx.trx(stx).tid, tx.trx(stx).dat, tx.trx(stx).rac)
                 If aResult.exm <> "success" Then
+                    InResultMode = False : btnResult.BackColor = System.Drawing.Color.Green
                     ans = qa.Answer("GET RESULT||" + aResult.exm, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
                     Exit Sub
                 End If
@@ -277,6 +282,7 @@ Partial Public Class TermComsMain
                 rst.Hide()
             End If
         Catch except As Exception
+            InResultMode = False : btnResult.BackColor = System.Drawing.Color.Green
             ans = qa.Answer("GET RESULT FAILED||" + tid + " Race " + rac.ToString + "||" + except.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
         End Try
     End Sub
@@ -362,6 +368,8 @@ Partial Public Class TermComsMain
 
     Private Sub SelectBet()
         stx = lstWagers.SelectedIndex
+        ' Clearing the list for a new search reports no selection.
+        If stx < 0 Then Exit Sub
         DisplayBet()
     End Sub
 

@@ -14,8 +14,8 @@ Public Class WagerTests
 
     <Fact>
     Public Sub FindsWagersByTrackAndClearsTheFilter()
-        Dim bel, all As String(), count As String
-        Answer(dates:=range) : Answer(dates:=range)
+        Dim bel, all, none As String(), count As String
+        Answer(dates:=range) : Answer(dates:=range) : Answer(dates:=range) : Answer()
         Act(Sub()
                 Main.txtTidx.Text = "bel"
                 FindWagers()
@@ -24,10 +24,16 @@ Public Class WagerTests
                 Main.Button2.PerformClick()
                 Main.btnGetWagerDate.PerformClick()
                 all = Wagers()
+                Main.txtRacx.Text = "two"
+                Main.btnGetWagerDate.PerformClick()
+                none = Wagers()
+                Main.Button3.PerformClick()
             End Sub)
         Assert.Equal({"S100203", "S100211", "S100215", "S100216", "S100217"}, bel)
         Assert.Equal("5", count)
         Assert.Equal(12, all.Length)
+        Assert.Empty(none)
+        Assert.Equal("FIND BETS||RACE two|IS NOT A NUMBER", Seen.Last)
     End Sub
 
     <Fact>
