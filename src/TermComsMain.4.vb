@@ -42,6 +42,7 @@ Partial Public Class TermComsMain
                         cmy = "COD"
                         pwd = "COD"
                     Case Else
+                        If st.Length < 3 Then Continue Do
                         hub = st(0).ToUpper
                         cmy = st(1).ToUpper
                         pwd = st(2).ToUpper
