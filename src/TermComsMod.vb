@@ -147,7 +147,7 @@ Module TermComsMod
             Case Is < 80 : rt = "Seventy" & nx(nl)
             Case 80 : rt = "Eightieth"
             Case Is < 90 : rt = "Eighty" & nx(nl)
-            Case 90 : rt = "Nintieth"
+            Case 90 : rt = "Ninetieth"
             Case Is < 100 : rt = "Ninety" & nx(nl)
             Case 100 : rt = "Hundredth"
         End Select
