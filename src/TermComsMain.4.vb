@@ -269,19 +269,24 @@ Partial Public Class TermComsMain
     Private Sub UpdateVenue()
         Dim v As New wsSOLVARA.Venue
         If VenChanged = False Then Exit Sub
-        v.lid = Long.Parse(b(1).Text)
-        v.org = b(2).Text.Trim
-        v.grp = b(3).Text.Trim
-        v.ven = b(4).Text.Trim
-        v.typ = b(5).Text.Trim
-        v.bal = Double.Parse(b(6).Text)
-        v.csh = Double.Parse(b(7).Text)
-        v.acc = b(8).Text.Trim
-        v.pin = b(9).Text.Trim
-        v.job = Integer.Parse(b(10).Text)
-        v.tx1 = b(11).Text.Trim
-        v.tx2 = b(12).Text.Trim
-        v.flg = Integer.Parse(b(13).Text)
+        Try
+            v.lid = Long.Parse(b(1).Text)
+            v.org = b(2).Text.Trim
+            v.grp = b(3).Text.Trim
+            v.ven = b(4).Text.Trim
+            v.typ = b(5).Text.Trim
+            v.bal = Double.Parse(b(6).Text)
+            v.csh = Double.Parse(b(7).Text)
+            v.acc = b(8).Text.Trim
+            v.pin = b(9).Text.Trim
+            v.job = Integer.Parse(b(10).Text)
+            v.tx1 = b(11).Text.Trim
+            v.tx2 = b(12).Text.Trim
+            v.flg = Integer.Parse(b(13).Text)
+        Catch ex As Exception
+            ans = qa.Answer("UPDATE VENUE||NOT SAVED||" & ex.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
+            Exit Sub
+        End Try
 
         Dim s As String = wsd.UpdateVenue(v)
         If s = "success" Then

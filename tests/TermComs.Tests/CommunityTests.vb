@@ -42,11 +42,16 @@ Public Class CommunityTests
     <Fact>
     Public Sub SavesAnEditedVenue()
         Dim red, saved As Color, venues As String()
+        Answer()
         Act(Sub()
                 Choose(Main.lstOrg, "Douglas Bets")
                 Choose(Main.lstGrp, "Harbour")
                 Choose(Main.lstVen, "Harbour Inn")
                 Main.b4.Text = "Harbour Hotel"
+                Dim balance As String = Main.b6.Text
+                Main.b6.Text = "lots"
+                Main.btnSave.PerformClick()
+                Main.b6.Text = balance
                 red = Main.btnSave.BackColor
                 Main.btnSave.PerformClick()
                 saved = Main.btnSave.BackColor
@@ -58,6 +63,7 @@ Public Class CommunityTests
         Assert.Equal(Color.Red, red)
         Assert.Equal(Color.DarkSlateGray, saved)
         Assert.Equal({"Harbour Hotel", "Sea Terminal"}, venues)
+        Assert.StartsWith("UPDATE VENUE||NOT SAVED||", Seen.Single)
     End Sub
 
     <Fact>
