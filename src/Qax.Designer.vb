@@ -14,8 +14,8 @@ Partial Class Qax
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents Buttons2 As Buttons.Buttons
-    Friend WithEvents Buttons1 As Buttons.Buttons
+    Friend WithEvents btnCancel As Buttons.Buttons
+    Friend WithEvents btnOk As Buttons.Buttons
     Friend WithEvents txtOut As System.Windows.Forms.TextBox
     Friend WithEvents lblHeader As System.Windows.Forms.Label
     Friend WithEvents RosCalendar1 As RosCalendar.rosCalendar
@@ -24,37 +24,37 @@ Partial Class Qax
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
-        Me.Buttons2 = New Buttons.Buttons
-        Me.Buttons1 = New Buttons.Buttons
+        Me.btnCancel = New Buttons.Buttons
+        Me.btnOk = New Buttons.Buttons
         Me.txtOut = New System.Windows.Forms.TextBox
         Me.lblHeader = New System.Windows.Forms.Label
         Me.RosCalendar1 = New RosCalendar.rosCalendar
         Me.txtIn = New System.Windows.Forms.RichTextBox
         Me.SuspendLayout()
         '
-        'Buttons2
+        'btnCancel
         '
-        Me.Buttons2.ButtonTheme = Buttons.Buttons.Themes.EmpressBar
-        Me.Buttons2.Location = New System.Drawing.Point(208, 448)
-        Me.Buttons2.Name = "Buttons2"
-        Me.Buttons2.Size = New System.Drawing.Size(192, 40)
-        Me.Buttons2.TabIndex = 9
-        Me.Buttons2.Text = "Buttons2"
-        Me.Buttons2.ThemeColor = System.Drawing.Color.SteelBlue
-        Me.Buttons2.ToggleColor = System.Drawing.Color.Empty
-        Me.Buttons2.Transparency = CType(15, Short)
+        Me.btnCancel.ButtonTheme = Buttons.Buttons.Themes.EmpressBar
+        Me.btnCancel.Location = New System.Drawing.Point(208, 448)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(192, 40)
+        Me.btnCancel.TabIndex = 9
+        Me.btnCancel.Text = "btnCancel"
+        Me.btnCancel.ThemeColor = System.Drawing.Color.SteelBlue
+        Me.btnCancel.ToggleColor = System.Drawing.Color.Empty
+        Me.btnCancel.Transparency = CType(15, Short)
         '
-        'Buttons1
+        'btnOk
         '
-        Me.Buttons1.ButtonTheme = Buttons.Buttons.Themes.EmpressBar
-        Me.Buttons1.Location = New System.Drawing.Point(8, 448)
-        Me.Buttons1.Name = "Buttons1"
-        Me.Buttons1.Size = New System.Drawing.Size(192, 40)
-        Me.Buttons1.TabIndex = 8
-        Me.Buttons1.Text = "Buttons1"
-        Me.Buttons1.ThemeColor = System.Drawing.Color.SteelBlue
-        Me.Buttons1.ToggleColor = System.Drawing.Color.Empty
-        Me.Buttons1.Transparency = CType(15, Short)
+        Me.btnOk.ButtonTheme = Buttons.Buttons.Themes.EmpressBar
+        Me.btnOk.Location = New System.Drawing.Point(8, 448)
+        Me.btnOk.Name = "btnOk"
+        Me.btnOk.Size = New System.Drawing.Size(192, 40)
+        Me.btnOk.TabIndex = 8
+        Me.btnOk.Text = "btnOk"
+        Me.btnOk.ThemeColor = System.Drawing.Color.SteelBlue
+        Me.btnOk.ToggleColor = System.Drawing.Color.Empty
+        Me.btnOk.Transparency = CType(15, Short)
         '
         'txtOut
         '
@@ -96,8 +96,8 @@ Partial Class Qax
         '
         Me.Controls.Add(Me.txtIn)
         Me.Controls.Add(Me.lblHeader)
-        Me.Controls.Add(Me.Buttons2)
-        Me.Controls.Add(Me.Buttons1)
+        Me.Controls.Add(Me.btnCancel)
+        Me.Controls.Add(Me.btnOk)
         Me.Controls.Add(Me.txtOut)
         Me.Controls.Add(Me.RosCalendar1)
         Me.Name = "Qax"

@@ -89,8 +89,8 @@ Public Class Qax
             .Controls.Add(lblHeader)
             .Controls.Add(txtOut)
             .Controls.Add(txtIn)
-            .Controls.Add(Buttons1)
-            .Controls.Add(Buttons2)
+            .Controls.Add(btnOk)
+            .Controls.Add(btnCancel)
             .Controls.Add(cal)
             cal.Location = New Point(8, 24)
         End With
@@ -114,38 +114,38 @@ Public Class Qax
     ''' their visibility from the last call.
     ''' </summary>
     Private Sub choosePresets(ByVal n As Integer)
-        Buttons1.Visible = True
-        Buttons2.Visible = True
+        btnOk.Visible = True
+        btnCancel.Visible = True
         txtOut.PasswordChar = Nothing
         Select Case n
             Case 0
-                Buttons1.Text = "Ok"
-                Buttons2.Visible = False
+                btnOk.Text = "Ok"
+                btnCancel.Visible = False
                 txtIn.Visible = True
                 txtOut.Visible = False
             Case 1
-                Buttons1.Text = "Ok"
-                Buttons2.Text = "Cancel"
+                btnOk.Text = "Ok"
+                btnCancel.Text = "Cancel"
                 txtIn.Visible = True
                 txtOut.Visible = False
             Case 2
-                Buttons1.Text = "Ok"
-                Buttons2.Text = "Cancel"
+                btnOk.Text = "Ok"
+                btnCancel.Text = "Cancel"
                 txtIn.Visible = True
                 txtOut.Visible = True
             Case 3
-                Buttons1.Text = "YES"
-                Buttons2.Text = "NO"
+                btnOk.Text = "YES"
+                btnCancel.Text = "NO"
                 txtIn.Visible = True
                 txtOut.Visible = True
             Case 4
-                Buttons1.Text = "YES"
-                Buttons2.Text = "NO"
+                btnOk.Text = "YES"
+                btnCancel.Text = "NO"
                 txtIn.Visible = True
                 txtOut.Visible = False
             Case 5
-                Buttons1.Text = "Ok"
-                Buttons2.Text = "Cancel"
+                btnOk.Text = "Ok"
+                btnCancel.Text = "Cancel"
                 txtIn.Visible = False
                 txtOut.Visible = False
                 ' Each date dialog gets a new calendar, so only this instance carries the date
@@ -156,10 +156,10 @@ Public Class Qax
                 cal.Visible = True
                 cal.oneDate = True
                 cal.msg = txtIn.Text
-                AddHandler cal.sDateChanged, AddressOf OnsDateChanged
+                AddHandler cal.sDateChanged, AddressOf OnStartDateChanged
             Case 6
-                Buttons1.Text = "Ok"
-                Buttons2.Text = "Cancel"
+                btnOk.Text = "Ok"
+                btnCancel.Text = "Cancel"
                 txtIn.Visible = False
                 txtOut.Visible = False
                 cal.Dispose()
@@ -167,21 +167,21 @@ Public Class Qax
                 cal.Visible = True
                 cal.twoDates = True
                 cal.msg = txtIn.Text
-                AddHandler cal.sDateChanged, AddressOf OnsDateChanged
-                AddHandler cal.eDateChanged, AddressOf OneDateChanged
+                AddHandler cal.sDateChanged, AddressOf OnStartDateChanged
+                AddHandler cal.eDateChanged, AddressOf OnEndDateChanged
             Case 7
-                Buttons1.Text = "Ok"
-                Buttons2.Text = "Cancel"
+                btnOk.Text = "Ok"
+                btnCancel.Text = "Cancel"
                 txtOut.PasswordChar = "*"c
                 txtIn.Visible = True
                 txtOut.Visible = True
         End Select
     End Sub
-    Private Sub OnsDateChanged(ByVal d As Date)
+    Private Sub OnStartDateChanged(ByVal d As Date)
         ' The pattern is zero-padded year-month-day, so the strings sort in date order.
         sDateX = d.ToString("yyyy-MM-dd")
     End Sub
-    Private Sub OneDateChanged(ByVal d As Date)
+    Private Sub OnEndDateChanged(ByVal d As Date)
         eDateX = d.ToString("yyyy-MM-dd")
     End Sub
     Private Sub LblHeader_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblHeader.MouseUp
@@ -197,12 +197,12 @@ Public Class Qax
     Private Sub LblHeader_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lblHeader.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             If blnMoving Then
-                Dim me1 As New Point
+                Dim newLocation As New Point
                 ' e.X is measured inside the header, which moves with the form. Grabbed at 50 and
                 ' now at 60, the form shifts 10 right and the pointer is back at 50.
-                me1.X = (Frm.Location.X + (e.X - MouseDownX))
-                me1.Y = (Frm.Location.Y + (e.Y - MouseDownY))
-                Frm.Location = me1
+                newLocation.X = (Frm.Location.X + (e.X - MouseDownX))
+                newLocation.Y = (Frm.Location.Y + (e.Y - MouseDownY))
+                Frm.Location = newLocation
             End If
         End If
     End Sub
@@ -219,12 +219,12 @@ Public Class Qax
             MyBase.OnKeyPress(e)
         End If
     End Sub
-    Private Sub Buttons1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttons1.Click
+    Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
         TextOut = txtOut.Text.Trim
         Frm.Close()
         RetValue = True
     End Sub
-    Private Sub Buttons2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttons2.Click
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ' The second button also fills TextOut, so callers must check the return value before
         ' using the text.
         TextOut = txtOut.Text.Trim

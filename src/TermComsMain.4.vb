@@ -234,33 +234,33 @@ Partial Public Class TermComsMain
         labOrg.Text &= vbCrLf & "GRP : " & grp
         labOrg.Text &= vbCrLf & "VEN : " & ven
     End Sub
-    Private Function GetOdx(ByVal g As String) As Integer
+    Private Function GetOdx(ByVal name As String) As Integer
         Dim cnt As Integer
         GetOdx = -1
         For cnt = 0 To (cy.nog - 1)
-            If cy.org(cnt).org.ToUpper = g.ToUpper Then
+            If cy.org(cnt).org.ToUpper = name.ToUpper Then
                 GetOdx = cnt
                 Exit For
             End If
         Next
     End Function
-    Private Function GetGdx(ByVal g As String) As Integer
+    Private Function GetGdx(ByVal name As String) As Integer
         Dim cnt As Integer
         GetGdx = -1
         For cnt = 0 To (cy.org(odx).ngp - 1)
-            If cy.org(odx).grp(cnt).grp.ToUpper = g.ToUpper Then
+            If cy.org(odx).grp(cnt).grp.ToUpper = name.ToUpper Then
                 GetGdx = cnt
                 Exit For
             End If
         Next
     End Function
-    Private Function GetVdx(ByVal g As String) As Integer
+    Private Function GetVdx(ByVal name As String) As Integer
         Dim s As String
         Dim cnt As Integer
         GetVdx = -1
         For cnt = 0 To (cy.org(odx).grp(gdx).nvn - 1)
             s = cy.org(odx).grp(gdx).ven(cnt).ven.ToUpper
-            If cy.org(odx).grp(gdx).ven(cnt).ven.ToUpper = g.ToUpper Then
+            If cy.org(odx).grp(gdx).ven(cnt).ven.ToUpper = name.ToUpper Then
                 GetVdx = cnt
                 Exit For
             End If

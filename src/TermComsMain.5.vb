@@ -26,8 +26,8 @@ Partial Public Class TermComsMain
                 Else
                     ans = qa.Answer("SEND MESSAGE ERROR||" + aMessage + "|NOT SENT|" + result, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
                 End If
-            Catch else1 As Exception
-                ans = qa.Answer("SEND MESSAGE ERROR|NOT SENT|" + else1.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
+            Catch ex As Exception
+                ans = qa.Answer("SEND MESSAGE ERROR|NOT SENT|" + ex.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
             End Try
         End If
     End Sub
@@ -55,8 +55,8 @@ Partial Public Class TermComsMain
                     ans = qa.Answer("||POTS EXCHANGE RATE|NOT CHANGED||EX:-|" + result, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
                 End If
             End If
-        Catch else1 As Exception
-            ans = qa.Answer("||POTS EXCHANGE RATE|NOT CHANGED||EX:-|" + else1.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
+        Catch ex As Exception
+            ans = qa.Answer("||POTS EXCHANGE RATE|NOT CHANGED||EX:-|" + ex.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
         End Try
     End Sub
 
@@ -76,8 +76,8 @@ Partial Public Class TermComsMain
                     ans = qa.Answer("||BASE EXCHANGE RATE|NOT CHANGED||EX:-|" + result, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
                 End If
             End If
-        Catch else1 As Exception
-            ans = qa.Answer("||BASE EXCHANGE RATE|NOT CHANGED||EX:-|" + else1.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
+        Catch ex As Exception
+            ans = qa.Answer("||BASE EXCHANGE RATE|NOT CHANGED||EX:-|" + ex.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
         End Try
     End Sub
     Private Sub SetTaxFactor()
@@ -96,8 +96,8 @@ Partial Public Class TermComsMain
                     ans = qa.Answer("||TAX FACTOR|NOT CHANGED||EX:-|" + result, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
                 End If
             End If
-        Catch else1 As Exception
-            ans = qa.Answer("||TAX FACTOR|NOT CHANGED||EX:-|" + else1.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
+        Catch ex As Exception
+            ans = qa.Answer("||TAX FACTOR|NOT CHANGED||EX:-|" + ex.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
         End Try
     End Sub
     Private Sub SetHeader()
@@ -111,8 +111,8 @@ Partial Public Class TermComsMain
                     ans = qa.Answer("||GWS HEADER:-||NOT RESET||EX:-|" + result, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
                 End If
             End If
-        Catch else1 As Exception
-            ans = qa.Answer("||GWS HEADER:-||NOT RESET||EX:-|" + else1.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
+        Catch ex As Exception
+            ans = qa.Answer("||GWS HEADER:-||NOT RESET||EX:-|" + ex.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
         End Try
     End Sub
 
@@ -157,12 +157,12 @@ Partial Public Class TermComsMain
     ''' nog, ngp and nvn are used as inclusive last indexes.
     ''' </summary>
     Private Function LidExists(ByVal x As Long) As Boolean
-        Dim gx, vx As Integer
+        Dim ox, gx As Integer
         Dim result As Boolean = False
-        For gx = 0 To cy.nog
-            For vx = 0 To cy.org(gx).ngp
-                For i As Integer = 0 To cy.org(gx).grp(vx).nvn
-                    If cy.org(gx).grp(vx).ven(i).lid = x Then
+        For ox = 0 To cy.nog
+            For gx = 0 To cy.org(ox).ngp
+                For vx As Integer = 0 To cy.org(ox).grp(gx).nvn
+                    If cy.org(ox).grp(gx).ven(vx).lid = x Then
                         result = True
                         Exit For
                     End If
@@ -184,15 +184,15 @@ Partial Public Class TermComsMain
     ''' </summary>
     Private Function NextLid() As Long
         Dim newLid As Double = 0
-        Dim exist As Boolean = False
+        Dim found As Boolean = False
         Dim rnd As New Random
-        Do Until exist
+        Do Until found
             newLid = rnd.NextDouble * 999999
             If newLid < 100000 Then newLid += 100000
             ' The same CLng conversion is used here and on return, so the id that was checked is
             ' the id handed back.
             If Not LidExists(CLng(newLid)) Then
-                exist = True
+                found = True
             End If
         Loop
         Return CLng(newLid)
@@ -281,9 +281,9 @@ Partial Public Class TermComsMain
                 btnResult.BackColor = System.Drawing.Color.Green
                 rst.Hide()
             End If
-        Catch except As Exception
+        Catch ex As Exception
             InResultMode = False : btnResult.BackColor = System.Drawing.Color.Green
-            ans = qa.Answer("GET RESULT FAILED||" + tid + " Race " + rac.ToString + "||" + except.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
+            ans = qa.Answer("GET RESULT FAILED||" + tid + " Race " + rac.ToString + "||" + ex.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
         End Try
     End Sub
 
@@ -327,8 +327,8 @@ Partial Public Class TermComsMain
                 ans = qa.Answer("OOPS! BET EDIT||CHANGES WERE NOT RECORDED!||" + result, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
             End If
 
-        Catch except As Exception
-            ans = qa.Answer("OOPS! BET EDIT||CHANGES WERE NOT RECORDED!||" + except.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
+        Catch ex As Exception
+            ans = qa.Answer("OOPS! BET EDIT||CHANGES WERE NOT RECORDED!||" + ex.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
         End Try
 
     End Sub
@@ -570,15 +570,15 @@ Partial Public Class TermComsMain
         GetBets()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnClearSig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearSig.Click
         txtSigx.Text = ""
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub btnClearTid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearTid.Click
         txtTidx.Text = ""
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub btnClearRace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearRace.Click
         txtRacx.Text = ""
     End Sub
 
@@ -632,7 +632,7 @@ Partial Public Class TermComsMain
         SetBaseRate()
     End Sub
 
-    Private Sub btmTax_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTaxRate.Click
+    Private Sub btnTaxRate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTaxRate.Click
         SetTaxFactor()
     End Sub
 

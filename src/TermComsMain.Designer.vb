@@ -90,9 +90,9 @@ Partial Public Class TermComsMain
         Me.btnLost = New System.Windows.Forms.Button
         Me.labT = New System.Windows.Forms.Label
         Me.Label28 = New System.Windows.Forms.Label
-        Me.Button3 = New Buttons.Buttons
-        Me.Button2 = New Buttons.Buttons
-        Me.Button1 = New Buttons.Buttons
+        Me.btnClearRace = New Buttons.Buttons
+        Me.btnClearTid = New Buttons.Buttons
+        Me.btnClearSig = New Buttons.Buttons
         Me.labCurrency = New System.Windows.Forms.Label
         Me.labFlg = New System.Windows.Forms.Label
         Me.Label27 = New System.Windows.Forms.Label
@@ -1045,9 +1045,9 @@ Partial Public Class TermComsMain
         Me.Panel5.Controls.Add(Me.btnLost)
         Me.Panel5.Controls.Add(Me.labT)
         Me.Panel5.Controls.Add(Me.Label28)
-        Me.Panel5.Controls.Add(Me.Button3)
-        Me.Panel5.Controls.Add(Me.Button2)
-        Me.Panel5.Controls.Add(Me.Button1)
+        Me.Panel5.Controls.Add(Me.btnClearRace)
+        Me.Panel5.Controls.Add(Me.btnClearTid)
+        Me.Panel5.Controls.Add(Me.btnClearSig)
         Me.Panel5.Controls.Add(Me.labCurrency)
         Me.Panel5.Controls.Add(Me.labFlg)
         Me.Panel5.Controls.Add(Me.Label27)
@@ -1337,44 +1337,44 @@ Partial Public Class TermComsMain
         Me.Label28.Text = "Unit"
         Me.Label28.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'Button3
+        'btnClearRace
         '
-        Me.Button3.BackColor = System.Drawing.Color.Gray
-        Me.Button3.ButtonTheme = Buttons.Buttons.Themes.Longhorn
-        Me.Button3.Location = New System.Drawing.Point(535, 117)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(16, 20)
-        Me.Button3.TabIndex = 329
-        Me.Button3.Text = "C"
-        Me.Button3.ThemeColor = System.Drawing.Color.Crimson
-        Me.Button3.ToggleColor = System.Drawing.Color.Empty
-        Me.Button3.Transparency = CType(15, Short)
+        Me.btnClearRace.BackColor = System.Drawing.Color.Gray
+        Me.btnClearRace.ButtonTheme = Buttons.Buttons.Themes.Longhorn
+        Me.btnClearRace.Location = New System.Drawing.Point(535, 117)
+        Me.btnClearRace.Name = "btnClearRace"
+        Me.btnClearRace.Size = New System.Drawing.Size(16, 20)
+        Me.btnClearRace.TabIndex = 329
+        Me.btnClearRace.Text = "C"
+        Me.btnClearRace.ThemeColor = System.Drawing.Color.Crimson
+        Me.btnClearRace.ToggleColor = System.Drawing.Color.Empty
+        Me.btnClearRace.Transparency = CType(15, Short)
         '
-        'Button2
+        'btnClearTid
         '
-        Me.Button2.BackColor = System.Drawing.Color.Gray
-        Me.Button2.ButtonTheme = Buttons.Buttons.Themes.Longhorn
-        Me.Button2.Location = New System.Drawing.Point(443, 117)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(16, 20)
-        Me.Button2.TabIndex = 328
-        Me.Button2.Text = "C"
-        Me.Button2.ThemeColor = System.Drawing.Color.Crimson
-        Me.Button2.ToggleColor = System.Drawing.Color.Empty
-        Me.Button2.Transparency = CType(15, Short)
+        Me.btnClearTid.BackColor = System.Drawing.Color.Gray
+        Me.btnClearTid.ButtonTheme = Buttons.Buttons.Themes.Longhorn
+        Me.btnClearTid.Location = New System.Drawing.Point(443, 117)
+        Me.btnClearTid.Name = "btnClearTid"
+        Me.btnClearTid.Size = New System.Drawing.Size(16, 20)
+        Me.btnClearTid.TabIndex = 328
+        Me.btnClearTid.Text = "C"
+        Me.btnClearTid.ThemeColor = System.Drawing.Color.Crimson
+        Me.btnClearTid.ToggleColor = System.Drawing.Color.Empty
+        Me.btnClearTid.Transparency = CType(15, Short)
         '
-        'Button1
+        'btnClearSig
         '
-        Me.Button1.BackColor = System.Drawing.Color.Gray
-        Me.Button1.ButtonTheme = Buttons.Buttons.Themes.Longhorn
-        Me.Button1.Location = New System.Drawing.Point(351, 119)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(16, 20)
-        Me.Button1.TabIndex = 327
-        Me.Button1.Text = "C"
-        Me.Button1.ThemeColor = System.Drawing.Color.Crimson
-        Me.Button1.ToggleColor = System.Drawing.Color.Empty
-        Me.Button1.Transparency = CType(15, Short)
+        Me.btnClearSig.BackColor = System.Drawing.Color.Gray
+        Me.btnClearSig.ButtonTheme = Buttons.Buttons.Themes.Longhorn
+        Me.btnClearSig.Location = New System.Drawing.Point(351, 119)
+        Me.btnClearSig.Name = "btnClearSig"
+        Me.btnClearSig.Size = New System.Drawing.Size(16, 20)
+        Me.btnClearSig.TabIndex = 327
+        Me.btnClearSig.Text = "C"
+        Me.btnClearSig.ThemeColor = System.Drawing.Color.Crimson
+        Me.btnClearSig.ToggleColor = System.Drawing.Color.Empty
+        Me.btnClearSig.Transparency = CType(15, Short)
         '
         'labCurrency
         '

@@ -94,9 +94,9 @@ Partial Public Class TermComsMain
     Friend WithEvents btnLost As System.Windows.Forms.Button
     Friend WithEvents labT As System.Windows.Forms.Label
     Friend WithEvents Label28 As System.Windows.Forms.Label
-    Friend WithEvents Button3 As Buttons.Buttons
-    Friend WithEvents Button2 As Buttons.Buttons
-    Friend WithEvents Button1 As Buttons.Buttons
+    Friend WithEvents btnClearRace As Buttons.Buttons
+    Friend WithEvents btnClearTid As Buttons.Buttons
+    Friend WithEvents btnClearSig As Buttons.Buttons
     Friend WithEvents labCurrency As System.Windows.Forms.Label
     Friend WithEvents labFlg As System.Windows.Forms.Label
     Friend WithEvents Label27 As System.Windows.Forms.Label

@@ -108,8 +108,7 @@ Module TermComsMod
     ''' </summary>
     Public Function SportIndex(ByVal a As String) As Integer
         Dim d As Integer
-        Dim sp As String = a.ToUpper
-        Select Case sp
+        Select Case a.ToUpper
             Case "G" : d = 1
             Case "T" : d = 2
             Case "H" : d = 3

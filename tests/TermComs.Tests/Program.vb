@@ -118,7 +118,7 @@ Friend Module Program
                 f.Close()
                 Continue For
             End If
-            If f.Controls.Find("Buttons1", False).Length = 0 Then Continue For
+            If f.Controls.Find("btnOk", False).Length = 0 Then Continue For
             Dim r() As Object = {Nothing, False, Nothing}
             SyncLock replies
                 If replies.Count > 0 Then r = replies.Dequeue Else Seen.Add("UNEXPECTED")
@@ -137,7 +137,7 @@ Friend Module Program
                     GetType(MonthCalendar).GetMethod("OnDateSelected", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mc, {New DateRangeEventArgs(d, d)})
                 Next
             End If
-            If r(1) Is Nothing Then f.Close() Else CType(f.Controls(If(CBool(r(1)), "Buttons1", "Buttons2")), Button).PerformClick()
+            If r(1) Is Nothing Then f.Close() Else CType(f.Controls(If(CBool(r(1)), "btnOk", "btnCancel")), Button).PerformClick()
         Next
     End Sub
 End Module

@@ -21,13 +21,13 @@ Public Class WagerTests
                 FindWagers()
                 bel = Wagers()
                 count = Main.labCount.Text
-                Main.Button2.PerformClick()
+                Main.btnClearTid.PerformClick()
                 Main.btnGetWagerDate.PerformClick()
                 all = Wagers()
                 Main.txtRacx.Text = "two"
                 Main.btnGetWagerDate.PerformClick()
                 none = Wagers()
-                Main.Button3.PerformClick()
+                Main.btnClearRace.PerformClick()
             End Sub)
         Assert.Equal({"S100203", "S100211", "S100215", "S100216", "S100217"}, bel)
         Assert.Equal("5", count)
