@@ -7,7 +7,7 @@ Public Class Qax
     Dim MouseDownX As Integer
     Dim MouseDownY As Integer
     ''' <summary>
-    ''' choosePresets switches on these numbers, so new members need a matching Case.
+    ''' choosePresets switches on these members, so a new member needs a matching Case.
     ''' </summary>
     Enum Presets
         onlyOK = 0
@@ -63,7 +63,7 @@ Public Class Qax
         End Set
     End Property
     Public Function Answer(ByVal MsgMessage As String, Optional ByVal Presets As Presets = Presets.onlyOK, Optional ByVal MsgHeader As String = "", Optional ByVal x As Integer = 0, Optional ByVal y As Integer = 0, Optional ByVal w As Integer = 408, Optional ByVal h As Integer = 496) As Boolean
-        lblHeader.Text = MsgHeader.ToString
+        lblHeader.Text = MsgHeader
         ' "|" in the message becomes a line break and "\" a tab, so "Name:\Ann|Age:\5" shows two
         ' lines with a tab after each label.
         txtIn.Text = MsgMessage.Replace("|", ControlChars.NewLine).Replace("\", ControlChars.Tab)
@@ -118,32 +118,32 @@ Public Class Qax
         btnCancel.Visible = True
         txtOut.PasswordChar = Nothing
         Select Case n
-            Case 0
+            Case Presets.onlyOK
                 btnOk.Text = "Ok"
                 btnCancel.Visible = False
                 txtIn.Visible = True
                 txtOut.Visible = False
-            Case 1
+            Case Presets.onlyOKCancel
                 btnOk.Text = "Ok"
                 btnCancel.Text = "Cancel"
                 txtIn.Visible = True
                 txtOut.Visible = False
-            Case 2
+            Case Presets.textOKCancel
                 btnOk.Text = "Ok"
                 btnCancel.Text = "Cancel"
                 txtIn.Visible = True
                 txtOut.Visible = True
-            Case 3
+            Case Presets.textYesNo
                 btnOk.Text = "YES"
                 btnCancel.Text = "NO"
                 txtIn.Visible = True
                 txtOut.Visible = True
-            Case 4
+            Case Presets.yesNo
                 btnOk.Text = "YES"
                 btnCancel.Text = "NO"
                 txtIn.Visible = True
                 txtOut.Visible = False
-            Case 5
+            Case Presets.oneDate
                 btnOk.Text = "Ok"
                 btnCancel.Text = "Cancel"
                 txtIn.Visible = False
@@ -157,7 +157,7 @@ Public Class Qax
                 cal.oneDate = True
                 cal.msg = txtIn.Text
                 AddHandler cal.sDateChanged, AddressOf OnStartDateChanged
-            Case 6
+            Case Presets.twoDatesOK
                 btnOk.Text = "Ok"
                 btnCancel.Text = "Cancel"
                 txtIn.Visible = False
@@ -169,7 +169,7 @@ Public Class Qax
                 cal.msg = txtIn.Text
                 AddHandler cal.sDateChanged, AddressOf OnStartDateChanged
                 AddHandler cal.eDateChanged, AddressOf OnEndDateChanged
-            Case 7
+            Case Presets.LoginOK
                 btnOk.Text = "Ok"
                 btnCancel.Text = "Cancel"
                 txtOut.PasswordChar = "*"c

@@ -8,7 +8,6 @@ Partial Public Class TermComsMain
 
     End Sub
     Public Sub GetCmy()
-        Dim sc As String = ""
         Dim st() As String
         odx = -1
         gdx = -1
@@ -152,7 +151,7 @@ Partial Public Class TermComsMain
         ClearVenue()
         With cy.org(odx).grp(gdx).ven(vdx)
             lid = .lid
-            sid = CLng(lid.ToString.Trim)
+            sid = lid
             b(1).Text = .lid.ToString
             b(2).Text = .org
             b(3).Text = .grp
@@ -255,11 +254,9 @@ Partial Public Class TermComsMain
         Next
     End Function
     Private Function GetVdx(ByVal name As String) As Integer
-        Dim s As String
         Dim cnt As Integer
         GetVdx = -1
         For cnt = 0 To (cy.org(odx).grp(gdx).nvn - 1)
-            s = cy.org(odx).grp(gdx).ven(cnt).ven.ToUpper
             If cy.org(odx).grp(gdx).ven(cnt).ven.ToUpper = name.ToUpper Then
                 GetVdx = cnt
                 Exit For
@@ -414,7 +411,7 @@ Partial Public Class TermComsMain
     Private Sub BypassIneda()
         If cmy = "" Then Exit Sub
         InedaBypass = Not InedaBypass
-        Dim s As String = wsd.ByPassIneda(InedaBypass)
+        wsd.ByPassIneda(InedaBypass)
         If InedaBypass Then
             btnineda.BackColor = Color.LightGreen
             btnineda.ForeColor = Color.Black
@@ -447,7 +444,6 @@ Partial Public Class TermComsMain
 
 
     Private Sub ResetCmy()
-        Dim s As String
         If cmy = "" Then Exit Sub
         If qa.Answer("RESET||DO YOU WANT TO||" _
             & "EXECUTE A SYSTEM RESET||" _
@@ -455,7 +451,7 @@ Partial Public Class TermComsMain
             btnResetCMY.BackColor = Color.LightGreen
             Application.DoEvents()
             Try
-                s = wsd.ResetCommunity(cmy)
+                wsd.ResetCommunity(cmy)
             Catch ex As Exception
                 ans = qa.Answer("||ex:-WARNING||SYSTEM RESET||NOT CONFIRMED" & ex.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
             End Try
@@ -466,7 +462,6 @@ Partial Public Class TermComsMain
     End Sub
 
     Private Sub ResetTid()
-        Dim s As String
         tid = txtTid.Text.ToUpper
         If cmy = "" Or tid = "" Then Exit Sub
         If qa.Answer("RESET||DO YOU WANT TO||" _
@@ -476,7 +471,7 @@ Partial Public Class TermComsMain
             btnResetProgram.BackColor = Color.LightGreen
             Application.DoEvents()
             Try
-                s = wsd.ResetProgram(tid)
+                wsd.ResetProgram(tid)
             Catch ex As Exception
                 ans = qa.Answer("||ex:-WARNING||SYSTEM RESET||NOT CONFIRMED" & ex.Message, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
             End Try

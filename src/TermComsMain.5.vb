@@ -34,22 +34,20 @@ Partial Public Class TermComsMain
 
     Private Sub SetPotsRate()
         If org = "" Then Exit Sub
-        Dim aVal As String
         Dim result As String
         Try
             ' Shows the cached rate to four decimals, so 1.23456 displays as 1.2346.
             If qa.Answer("||RESET||POTS EXCHANGE RATE:-|" + cy.org(odx).exo.ToString("0.0000"), Qax.Presets.textOKCancel, "", 0, 0, 408, 496) Then
-                aVal = qa.TextOut
                 ' Input that is not a number throws and is reported by the catch below, leaving
                 ' the rate unchanged.
-                Dim aVal2 As Double = Double.Parse(aVal)
-                result = wsd.SetPotsRate(org, aVal2)
+                Dim aVal As Double = Double.Parse(qa.TextOut)
+                result = wsd.SetPotsRate(org, aVal)
                 ' This service call reports success as "complete", while the base and tax rate
                 ' calls return "success".
                 If result = "complete" Then
                     ' The cached rate is changed only after the server accepts the new value, and
                     ' it is narrowed to Single.
-                    cy.org(odx).exo = CSng(aVal2)
+                    cy.org(odx).exo = CSng(aVal)
                     DisplayRates()
                 Else
                     ans = qa.Answer("||POTS EXCHANGE RATE|NOT CHANGED||EX:-|" + result, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
@@ -62,15 +60,13 @@ Partial Public Class TermComsMain
 
     Private Sub SetBaseRate()
         If org = "" Then Exit Sub
-        Dim aVal As String
         Dim result As String
         Try
             If qa.Answer("||RESET||BASE EXCHANGE RATE:-|" + cy.org(odx).exr.ToString("0.0000"), Qax.Presets.textOKCancel, "", 0, 0, 408, 496) Then
-                aVal = qa.TextOut
-                Dim aVal2 As Double = Double.Parse(aVal)
-                result = wsd.SetBaseRate(org, aVal2)
+                Dim aVal As Double = Double.Parse(qa.TextOut)
+                result = wsd.SetBaseRate(org, aVal)
                 If result = "success" Then
-                    cy.org(odx).exr = CSng(aVal2)
+                    cy.org(odx).exr = CSng(aVal)
                     DisplayRates()
                 Else
                     ans = qa.Answer("||BASE EXCHANGE RATE|NOT CHANGED||EX:-|" + result, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
@@ -82,15 +78,13 @@ Partial Public Class TermComsMain
     End Sub
     Private Sub SetTaxFactor()
         If org = "" Then Exit Sub
-        Dim aVal As String
         Dim result As String
         Try
             If qa.Answer("||RESET||TAX FACTOR:-|" + cy.org(odx).exx.ToString("0.0000"), Qax.Presets.textOKCancel, "", 0, 0, 408, 496) Then
-                aVal = qa.TextOut
-                Dim aVal2 As Double = Double.Parse(aVal)
-                result = wsd.SetTaxRate(org, aVal2)
+                Dim aVal As Double = Double.Parse(qa.TextOut)
+                result = wsd.SetTaxRate(org, aVal)
                 If result = "success" Then
-                    cy.org(odx).exx = CSng(aVal2)
+                    cy.org(odx).exx = CSng(aVal)
                     DisplayRates()
                 Else
                     ans = qa.Answer("||TAX FACTOR|NOT CHANGED||EX:-|" + result, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
@@ -266,10 +260,9 @@ Partial Public Class TermComsMain
             InResultMode = Not InResultMode
             If InResultMode Then
                 btnResult.BackColor = System.Drawing.Color.RosyBrown
-                Dim aResult As New wsSOLVARA.RaceResult
                 ' Uses the selected wager's terminal, date and race, so a wager must be selected
                 ' first.
-                aResult = wsd.GetRaceResult(tx.trx(stx).tid, tx.trx(stx).dat, tx.trx(stx).rac)
+                Dim aResult As wsSOLVARA.RaceResult = wsd.GetRaceResult(tx.trx(stx).tid, tx.trx(stx).dat, tx.trx(stx).rac)
                 If aResult.exm <> "success" Then
                     InResultMode = False : btnResult.BackColor = System.Drawing.Color.Green
                     ans = qa.Answer("GET RESULT||" + aResult.exm, Qax.Presets.onlyOK, "", 0, 0, 408, 496)
@@ -399,7 +392,6 @@ Partial Public Class TermComsMain
         labSts.Text = wgr.sts.ToUpper
         txtPay.Text = wgr.pay.ToString
         txtRfd.Text = wgr.rfd.ToString
-        wgr = Nothing
         DisplayFlag()
     End Sub
 
@@ -456,7 +448,7 @@ Partial Public Class TermComsMain
         Dim aTag As Integer = CInt(DirectCast(sender, Control).Tag)
         Select Case e.KeyChar
             ' Enter moves to the next box, wrapping from 13 back to 1.
-            Case Chr(13)
+            Case ControlChars.Cr
                 If aTag < 13 Then
                     b(aTag + 1).Focus()
                 Else
@@ -481,7 +473,6 @@ Partial Public Class TermComsMain
     End Sub
 
     Private Sub b1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles b1.TextChanged, b2.TextChanged, b3.TextChanged, b4.TextChanged, b5.TextChanged, b6.TextChanged, b7.TextChanged, b8.TextChanged, b9.TextChanged, b10.TextChanged, b11.TextChanged, b12.TextChanged, b13.TextChanged
-        Dim aTag As Integer = CInt(DirectCast(sender, Control).Tag)
         ' Any edit marks the venue as changed and turns Save red.
         btnSave.BackColor = System.Drawing.Color.Red
         VenChanged = True

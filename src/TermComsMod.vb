@@ -186,8 +186,7 @@ Module TermComsMod
     End Function
 
     Public Function TrackName(ByVal a As String) As String
-        Dim tn As String = ""
-        Return tn
+        Return ""
     End Function
 
     Public Function Capinit(ByVal origText As String) As String
