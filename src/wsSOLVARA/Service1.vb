@@ -349,6 +349,56 @@ Namespace wsSOLVARA
         '''<remarks/>
         Public Event SetAxsControlCompleted As SetAxsControlCompletedEventHandler
         
+        Public Event GetAxsControlCompleted As GetAxsControlCompletedEventHandler
+        Public Event GetTracksCompleted As GetTracksCompletedEventHandler
+        Public Event GetRacesCompleted As GetRacesCompletedEventHandler
+        Public Event GetScratchesCompleted As GetScratchesCompletedEventHandler
+        Public Event GetRunnersCompleted As GetRunnersCompletedEventHandler
+        Public Event GetRunnerCompleted As GetRunnerCompletedEventHandler
+        Public Event GetToteCompleted As GetToteCompletedEventHandler
+        Public Event GetTerminalRecordCompleted As GetTerminalRecordCompletedEventHandler
+        Public Event GetPoolsCompleted As GetPoolsCompletedEventHandler
+        Public Event GetJobRecordCompleted As GetJobRecordCompletedEventHandler
+        Public Event ClearJobRecordCompleted As ClearJobRecordCompletedEventHandler
+        Public Event SetTerminalFlagCompleted As SetTerminalFlagCompletedEventHandler
+        Public Event SetCashCompleted As SetCashCompletedEventHandler
+        Public Event GetCmyRecordCompleted As GetCmyRecordCompletedEventHandler
+        Public Event GetOrgRecordCompleted As GetOrgRecordCompletedEventHandler
+        Public Event GetVideoListCompleted As GetVideoListCompletedEventHandler
+        Public Event GetFilePathCompleted As GetFilePathCompletedEventHandler
+        Public Event GetRaceResultCompleted As GetRaceResultCompletedEventHandler
+        Public Event GetRaceProgramCompleted As GetRaceProgramCompletedEventHandler
+        Public Event UpdateTransactionCompleted As UpdateTransactionCompletedEventHandler
+        Public Event GetEditTransactionsCompleted As GetEditTransactionsCompletedEventHandler
+        Public Event GetVenueStatusCompleted As GetVenueStatusCompletedEventHandler
+        Public Event GetDateSummaryCompleted As GetDateSummaryCompletedEventHandler
+        Public Event GetVenueSummaryCompleted As GetVenueSummaryCompletedEventHandler
+        Public Event GetTransactionsCompleted As GetTransactionsCompletedEventHandler
+        Public Event GetCashReportCompleted As GetCashReportCompletedEventHandler
+        Public Event GetDayReportCompleted As GetDayReportCompletedEventHandler
+        
+        '''<remarks/>
+        Public Shadows Sub CancelAsync(ByVal userState As Object)
+            ' Cancels the pending call that was started with this same userState object. A
+            ' cancelled call still runs its completion callback, and that callback reports
+            ' Cancelled as True.
+            MyBase.CancelAsync(userState)
+        End Sub
+        
+        Private Function IsLocalFileSystemWebService(ByVal url As String) As Boolean
+            ' Nothing returns False before the Uri is built, so New Uri never sees a null
+            ' argument.
+            If ((url Is Nothing) OrElse (url Is String.Empty)) Then
+                Return False
+            End If
+            ' A relative or malformed URL throws UriFormatException here instead of returning
+            ' False, so callers must pass an absolute URL.
+            Dim wsUri As System.Uri = New System.Uri(url)
+            If ((wsUri.Port >= 1024) AndAlso (String.Compare(wsUri.Host, "localHost", System.StringComparison.OrdinalIgnoreCase) = 0)) Then
+                Return True
+            End If
+            Return False
+        End Function
     End Class
     
 End Namespace

@@ -318,33 +318,226 @@ Namespace wsSOLVARA
         End Sub
         
         
-        Public Event GetAxsControlCompleted As GetAxsControlCompletedEventHandler
-        Public Event GetTracksCompleted As GetTracksCompletedEventHandler
-        Public Event GetRacesCompleted As GetRacesCompletedEventHandler
-        Public Event GetScratchesCompleted As GetScratchesCompletedEventHandler
-        Public Event GetRunnersCompleted As GetRunnersCompletedEventHandler
-        Public Event GetRunnerCompleted As GetRunnerCompletedEventHandler
-        Public Event GetToteCompleted As GetToteCompletedEventHandler
-        Public Event GetTerminalRecordCompleted As GetTerminalRecordCompletedEventHandler
-        Public Event GetPoolsCompleted As GetPoolsCompletedEventHandler
-        Public Event GetJobRecordCompleted As GetJobRecordCompletedEventHandler
-        Public Event ClearJobRecordCompleted As ClearJobRecordCompletedEventHandler
-        Public Event SetTerminalFlagCompleted As SetTerminalFlagCompletedEventHandler
-        Public Event SetCashCompleted As SetCashCompletedEventHandler
-        Public Event GetCmyRecordCompleted As GetCmyRecordCompletedEventHandler
-        Public Event GetOrgRecordCompleted As GetOrgRecordCompletedEventHandler
-        Public Event GetVideoListCompleted As GetVideoListCompletedEventHandler
-        Public Event GetFilePathCompleted As GetFilePathCompletedEventHandler
-        Public Event GetRaceResultCompleted As GetRaceResultCompletedEventHandler
-        Public Event GetRaceProgramCompleted As GetRaceProgramCompletedEventHandler
-        Public Event UpdateTransactionCompleted As UpdateTransactionCompletedEventHandler
-        Public Event GetEditTransactionsCompleted As GetEditTransactionsCompletedEventHandler
-        Public Event GetVenueStatusCompleted As GetVenueStatusCompletedEventHandler
-        Public Event GetDateSummaryCompleted As GetDateSummaryCompletedEventHandler
-        Public Event GetVenueSummaryCompleted As GetVenueSummaryCompletedEventHandler
-        Public Event GetTransactionsCompleted As GetTransactionsCompletedEventHandler
-        Public Event GetCashReportCompleted As GetCashReportCompletedEventHandler
-        Public Event GetDayReportCompleted As GetDayReportCompletedEventHandler
+        ''' <summary>
+        ''' userState is returned in the completion event to tell calls apart. The base class keys
+        ''' pending calls by it, so calls that overlap need distinct objects. Every call made with
+        ''' Nothing shares one key, so a second such call while one is still pending is rejected.
+        ''' </summary>
+        Public Overloads Sub notifyStartBettingAsync(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal time As String, ByVal userState As Object)
+            ' The callback delegate is created on first use and then reused for every later call
+            ' of this operation.
+            If (Me.notifyStartBettingOperationCompleted Is Nothing) Then
+                Me.notifyStartBettingOperationCompleted = AddressOf Me.OnnotifyStartBettingOperationCompleted
+            End If
+            ' The array order must match the parameter list of the synchronous notifyStartBetting
+            ' method, because the base class binds these values to that method's parameters by
+            ' position under the operation name given here.
+            Me.InvokeAsync("notifyStartBetting", New Object() {ToteID, programName, race, time}, Me.notifyStartBettingOperationCompleted, userState)
+        End Sub
+        
+        ''' <summary>
+        ''' This runs on the synchronization context captured when InvokeAsync was called. For a
+        ''' call started from a Windows Forms UI thread, that is the UI thread, so handlers can
+        ''' touch controls directly.
+        ''' </summary>
+        Private Sub OnnotifyStartBettingOperationCompleted(ByVal arg As Object)
+            ' Not applies to the whole Is test. If no handler is attached, the reply and any error
+            ' it carries are dropped without notice.
+            If (Not (Me.notifyStartBettingCompletedEvent) Is Nothing) Then
+                ' The base class always passes InvokeCompletedEventArgs here, so this cast holds
+                ' for every completion.
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent notifyStartBettingCompleted(Me, New notifyStartBettingCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        ''' <summary>
+        ''' The SOAPAction and namespaces must match the service exactly. Under Wrapped, Literal
+        ''' use, each parameter name becomes the XML element name, so renaming a parameter changes
+        ''' the request the service receives.
+        ''' </summary>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/notifyStopBetting", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function notifyStopBetting(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal time As String) As String
+            ' This blocks until the reply arrives. A SOAP fault is thrown as an exception, not
+            ' returned as a string. results(0) holds the operation's return value.
+            Dim results() As Object = Me.Invoke("notifyStopBetting", New Object() {ToteID, programName, race, time})
+            Return CType(results(0),String)
+        End Function
+        
+        ''' <summary>
+        ''' The array must stay in the same order as in notifyStopBetting. The callback runs on a
+        ''' pool thread, not on the caller's synchronization context.
+        ''' </summary>
+        Public Function BeginnotifyStopBetting(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal time As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("notifyStopBetting", New Object() {ToteID, programName, race, time}, callback, asyncState)
+        End Function
+        
+        ''' <summary>
+        ''' asyncResult must be the value returned by the matching BeginnotifyStopBetting. A fault
+        ''' or transport error raised during the call is thrown here.
+        ''' </summary>
+        Public Function EndnotifyStopBetting(ByVal asyncResult As System.IAsyncResult) As String
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),String)
+        End Function
+        
+        ''' <summary>
+        ''' This passes Nothing as userState, so it cannot overlap with another pending call that
+        ''' also uses Nothing.
+        ''' </summary>
+        Public Overloads Sub notifyStopBettingAsync(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal time As String)
+            Me.notifyStopBettingAsync(ToteID, programName, race, time, Nothing)
+        End Sub
+        
+        Public Overloads Sub notifyStopBettingAsync(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal time As String, ByVal userState As Object)
+            If (Me.notifyStopBettingOperationCompleted Is Nothing) Then
+                Me.notifyStopBettingOperationCompleted = AddressOf Me.OnnotifyStopBettingOperationCompleted
+            End If
+            ' The order is ToteID, programName, race, time, the same as in the synchronous call.
+            Me.InvokeAsync("notifyStopBetting", New Object() {ToteID, programName, race, time}, Me.notifyStopBettingOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnnotifyStopBettingOperationCompleted(ByVal arg As Object)
+            ' With no notifyStopBettingCompleted handler attached, the completion is discarded,
+            ' including any error.
+            If (Not (Me.notifyStopBettingCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent notifyStopBettingCompleted(Me, New notifyStopBettingCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        ''' <summary>
+        ''' MTP goes on the wire as an integer and postTime as the caller's string unchanged.
+        ''' Nothing here checks or formats either value.
+        ''' </summary>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/updateRaceTimes", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function updateRaceTimes(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal MTP As Integer, ByVal postTime As String) As String
+            ' The order ToteID, programName, race, MTP, postTime must match the method signature.
+            ' Swapping the two Integer values would still serialize but would send race and MTP
+            ' under the wrong elements.
+            Dim results() As Object = Me.Invoke("updateRaceTimes", New Object() {ToteID, programName, race, MTP, postTime})
+            Return CType(results(0),String)
+        End Function
+        
+        ''' <summary>
+        ''' Begin and End must be paired. Each Begin left without its End keeps the call's result
+        ''' alive until it is collected.
+        ''' </summary>
+        Public Function BeginupdateRaceTimes(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal MTP As Integer, ByVal postTime As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("updateRaceTimes", New Object() {ToteID, programName, race, MTP, postTime}, callback, asyncState)
+        End Function
+        
+        Public Function EndupdateRaceTimes(ByVal asyncResult As System.IAsyncResult) As String
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),String)
+        End Function
+        
+        Public Overloads Sub updateRaceTimesAsync(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal MTP As Integer, ByVal postTime As String)
+            Me.updateRaceTimesAsync(ToteID, programName, race, MTP, postTime, Nothing)
+        End Sub
+        
+        ''' <summary>
+        ''' With Nothing as userState, only one updateRaceTimes call, or other call passing Nothing,
+        ''' can be pending on this proxy at a time.
+        ''' </summary>
+        Public Overloads Sub updateRaceTimesAsync(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal MTP As Integer, ByVal postTime As String, ByVal userState As Object)
+            If (Me.updateRaceTimesOperationCompleted Is Nothing) Then
+                Me.updateRaceTimesOperationCompleted = AddressOf Me.OnupdateRaceTimesOperationCompleted
+            End If
+            Me.InvokeAsync("updateRaceTimes", New Object() {ToteID, programName, race, MTP, postTime}, Me.updateRaceTimesOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnupdateRaceTimesOperationCompleted(ByVal arg As Object)
+            ' Skipped when no handler is attached, so a failed update goes unreported.
+            If (Not (Me.updateRaceTimesCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent updateRaceTimesCompleted(Me, New updateRaceTimesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        ''' <summary>
+        ''' runner and status are sent as given. status is a free string, and the reply string is
+        ''' the only sign of whether the service accepted it.
+        ''' </summary>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/notifyRunnerStatus", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function notifyRunnerStatus(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal runner As Integer, ByVal status As String) As String
+            ' race and runner are both Integer, so an order mistake here compiles and serializes
+            ' without any warning.
+            Dim results() As Object = Me.Invoke("notifyRunnerStatus", New Object() {ToteID, programName, race, runner, status})
+            Return CType(results(0),String)
+        End Function
+        
+        Public Function BeginnotifyRunnerStatus(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal runner As Integer, ByVal status As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("notifyRunnerStatus", New Object() {ToteID, programName, race, runner, status}, callback, asyncState)
+        End Function
+        
+        Public Function EndnotifyRunnerStatus(ByVal asyncResult As System.IAsyncResult) As String
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),String)
+        End Function
+        
+        Public Overloads Sub notifyRunnerStatusAsync(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal runner As Integer, ByVal status As String)
+            Me.notifyRunnerStatusAsync(ToteID, programName, race, runner, status, Nothing)
+        End Sub
+        
+        ''' <summary>
+        ''' The argument array mirrors notifyRunnerStatus so the base class can bind it by position.
+        ''' </summary>
+        Public Overloads Sub notifyRunnerStatusAsync(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal runner As Integer, ByVal status As String, ByVal userState As Object)
+            If (Me.notifyRunnerStatusOperationCompleted Is Nothing) Then
+                Me.notifyRunnerStatusOperationCompleted = AddressOf Me.OnnotifyRunnerStatusOperationCompleted
+            End If
+            Me.InvokeAsync("notifyRunnerStatus", New Object() {ToteID, programName, race, runner, status}, Me.notifyRunnerStatusOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnnotifyRunnerStatusOperationCompleted(ByVal arg As Object)
+            If (Not (Me.notifyRunnerStatusCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent notifyRunnerStatusCompleted(Me, New notifyRunnerStatusCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        ''' <summary>
+        ''' betType is passed through as a string. The service's reply string is returned unchanged
+        ''' to the caller.
+        ''' </summary>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/notifyWillPays", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function notifyWillPays(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal betType As String) As String
+            ' The four values bind by position to ToteID, programName, race, betType.
+            Dim results() As Object = Me.Invoke("notifyWillPays", New Object() {ToteID, programName, race, betType})
+            Return CType(results(0),String)
+        End Function
+        
+        Public Function BeginnotifyWillPays(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal betType As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("notifyWillPays", New Object() {ToteID, programName, race, betType}, callback, asyncState)
+        End Function
+        
+        Public Function EndnotifyWillPays(ByVal asyncResult As System.IAsyncResult) As String
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),String)
+        End Function
+        
+        Public Overloads Sub notifyWillPaysAsync(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal betType As String)
+            Me.notifyWillPaysAsync(ToteID, programName, race, betType, Nothing)
+        End Sub
+        
+        ''' <summary>
+        ''' Completion is reported through notifyWillPaysCompleted and carries this userState.
+        ''' </summary>
+        Public Overloads Sub notifyWillPaysAsync(ByVal ToteID As String, ByVal programName As String, ByVal race As Integer, ByVal betType As String, ByVal userState As Object)
+            If (Me.notifyWillPaysOperationCompleted Is Nothing) Then
+                Me.notifyWillPaysOperationCompleted = AddressOf Me.OnnotifyWillPaysOperationCompleted
+            End If
+            Me.InvokeAsync("notifyWillPays", New Object() {ToteID, programName, race, betType}, Me.notifyWillPaysOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnnotifyWillPaysOperationCompleted(ByVal arg As Object)
+            If (Not (Me.notifyWillPaysCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent notifyWillPaysCompleted(Me, New notifyWillPaysCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
     End Class
     
 End Namespace

@@ -13,6 +13,99 @@ Namespace wsSOLVARA
     Partial Public Class Service1
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetTracks", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetTracks(ByVal lid As Long) As Tracks
+            ' lid is sent as an xsd:long, so values above the Integer range travel intact.
+            Dim results() As Object = Me.Invoke("GetTracks", New Object() {lid})
+            Return CType(results(0),Tracks)
+        End Function
+        
+        '''<remarks/>
+        Public Function BeginGetTracks(ByVal lid As Long, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("GetTracks", New Object() {lid}, callback, asyncState)
+        End Function
+        
+        '''<remarks/>
+        Public Function EndGetTracks(ByVal asyncResult As System.IAsyncResult) As Tracks
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),Tracks)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub GetTracksAsync(ByVal lid As Long)
+            Me.GetTracksAsync(lid, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub GetTracksAsync(ByVal lid As Long, ByVal userState As Object)
+            If (Me.GetTracksOperationCompleted Is Nothing) Then
+                Me.GetTracksOperationCompleted = AddressOf Me.OnGetTracksOperationCompleted
+            End If
+            Me.InvokeAsync("GetTracks", New Object() {lid}, Me.GetTracksOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnGetTracksOperationCompleted(ByVal arg As Object)
+            If (Not (Me.GetTracksCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent GetTracksCompleted(Me, New GetTracksCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetRaces", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetRaces(ByVal tid As String) As Races
+            ' GetRaces and GetScratches both return a Races object, so one result type serves both
+            ' calls.
+            Dim results() As Object = Me.Invoke("GetRaces", New Object() {tid})
+            Return CType(results(0),Races)
+        End Function
+        
+        '''<remarks/>
+        Public Function BeginGetRaces(ByVal tid As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("GetRaces", New Object() {tid}, callback, asyncState)
+        End Function
+        
+        '''<remarks/>
+        Public Function EndGetRaces(ByVal asyncResult As System.IAsyncResult) As Races
+            ' One result slot only: results(0) is the return value, and this operation defines no
+            ' out parameters.
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),Races)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub GetRacesAsync(ByVal tid As String)
+            Me.GetRacesAsync(tid, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub GetRacesAsync(ByVal tid As String, ByVal userState As Object)
+            If (Me.GetRacesOperationCompleted Is Nothing) Then
+                Me.GetRacesOperationCompleted = AddressOf Me.OnGetRacesOperationCompleted
+            End If
+            Me.InvokeAsync("GetRaces", New Object() {tid}, Me.GetRacesOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnGetRacesOperationCompleted(ByVal arg As Object)
+            If (Not (Me.GetRacesCompletedEvent) Is Nothing) Then
+                ' Results, Error and Cancelled are copied straight from the proxy's own arguments.
+                ' A cancelled call still raises this event, with Cancelled set.
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent GetRacesCompleted(Me, New GetRacesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetScratches", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetScratches(ByVal tid As String, ByVal r1 As Integer, ByVal r2 As Integer) As Races
+            ' The order tid, r1, r2 is positional. Swapping r1 and r2 sends each value under the
+            ' other element's name without any error on this side.
+            Dim results() As Object = Me.Invoke("GetScratches", New Object() {tid, r1, r2})
+            Return CType(results(0),Races)
+        End Function
+        
+        
         Public Function BeginGetScratches(ByVal tid As String, ByVal r1 As Integer, ByVal r2 As Integer, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
             ' The callback is not marshalled to the UI thread, so it must not touch Windows Forms
             ' controls directly. Every Begin call should be matched by exactly one End call on
@@ -518,6 +611,128 @@ Namespace wsSOLVARA
             Dim results() As Object = Me.EndInvoke(asyncResult)
             Return CType(results(0),FilePath)
         End Function
+        
+        
+        '''<remarks/>
+        Public Overloads Sub GetFilePathAsync(ByVal ext As String, ByVal tid As String, ByVal dat As String, ByVal rac As Integer)
+            Me.GetFilePathAsync(ext, tid, dat, rac, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub GetFilePathAsync(ByVal ext As String, ByVal tid As String, ByVal dat As String, ByVal rac As Integer, ByVal userState As Object)
+            ' The delegate is created on the first call and reused for every later call of this
+            ' operation. All calls share the one handler, and the event they raise tells them
+            ' apart by userState.
+            If (Me.GetFilePathOperationCompleted Is Nothing) Then
+                Me.GetFilePathOperationCompleted = AddressOf Me.OnGetFilePathOperationCompleted
+            End If
+            ' The name string must equal the name of a method on this class that carries the SOAP
+            ' mapping. The order of the array must match that method's parameters, because the
+            ' values are sent by position.
+            Me.InvokeAsync("GetFilePath", New Object() {ext, tid, dat, rac}, Me.GetFilePathOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnGetFilePathOperationCompleted(ByVal arg As Object)
+            ' With no handler attached, the reply is dropped without building event arguments, and
+            ' the outcome of the call is lost.
+            If (Not (Me.GetFilePathCompletedEvent) Is Nothing) Then
+                ' InvokeAsync always hands its callback an InvokeCompletedEventArgs, so this cast
+                ' matches what the base class posts.
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                ' Results, Error and Cancelled are passed through unchanged. A handler must check
+                ' Error and Cancelled before it uses the result.
+                RaiseEvent GetFilePathCompleted(Me, New GetFilePathCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetRaceResult", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetRaceResult(ByVal tid As String, ByVal dat As String, ByVal rac As Integer) As RaceResult
+            ' This call blocks the calling thread until the reply arrives or the request times
+            ' out. A fault returned by the server surfaces here as an exception.
+            Dim results() As Object = Me.Invoke("GetRaceResult", New Object() {tid, dat, rac})
+            ' Element 0 of the results array holds the return value. Out or ByRef values would
+            ' follow it at higher indexes.
+            Return CType(results(0),RaceResult)
+        End Function
+        
+        '''<remarks/>
+        Public Function BeginGetRaceResult(ByVal tid As String, ByVal dat As String, ByVal rac As Integer, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            ' The returned IAsyncResult must later be passed to EndGetRaceResult to collect the
+            ' result or the error.
+            Return Me.BeginInvoke("GetRaceResult", New Object() {tid, dat, rac}, callback, asyncState)
+        End Function
+        
+        '''<remarks/>
+        Public Function EndGetRaceResult(ByVal asyncResult As System.IAsyncResult) As RaceResult
+            ' EndInvoke waits if the call has not finished yet. Any fault from the request is
+            ' thrown here rather than in the callback.
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),RaceResult)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub GetRaceResultAsync(ByVal tid As String, ByVal dat As String, ByVal rac As Integer)
+            ' The overload without userState passes Nothing, so the completion event receives no
+            ' state to tell calls apart.
+            Me.GetRaceResultAsync(tid, dat, rac, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub GetRaceResultAsync(ByVal tid As String, ByVal dat As String, ByVal rac As Integer, ByVal userState As Object)
+            If (Me.GetRaceResultOperationCompleted Is Nothing) Then
+                Me.GetRaceResultOperationCompleted = AddressOf Me.OnGetRaceResultOperationCompleted
+            End If
+            Me.InvokeAsync("GetRaceResult", New Object() {tid, dat, rac}, Me.GetRaceResultOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnGetRaceResultOperationCompleted(ByVal arg As Object)
+            If (Not (Me.GetRaceResultCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                ' The handler runs on the synchronization context captured when the Async method
+                ' was called. A call started from the Windows Forms UI thread therefore completes
+                ' on that thread, and the handler can touch controls directly.
+                RaiseEvent GetRaceResultCompleted(Me, New GetRaceResultCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetRaceProgram", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetRaceProgram(ByVal tid As String, ByVal rac As Integer) As RaceProgram
+            Dim results() As Object = Me.Invoke("GetRaceProgram", New Object() {tid, rac})
+            Return CType(results(0),RaceProgram)
+        End Function
+        
+        '''<remarks/>
+        Public Function BeginGetRaceProgram(ByVal tid As String, ByVal rac As Integer, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("GetRaceProgram", New Object() {tid, rac}, callback, asyncState)
+        End Function
+        
+        '''<remarks/>
+        Public Function EndGetRaceProgram(ByVal asyncResult As System.IAsyncResult) As RaceProgram
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),RaceProgram)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub GetRaceProgramAsync(ByVal tid As String, ByVal rac As Integer)
+            Me.GetRaceProgramAsync(tid, rac, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub GetRaceProgramAsync(ByVal tid As String, ByVal rac As Integer, ByVal userState As Object)
+            If (Me.GetRaceProgramOperationCompleted Is Nothing) Then
+                Me.GetRaceProgramOperationCompleted = AddressOf Me.OnGetRaceProgramOperationCompleted
+            End If
+            Me.InvokeAsync("GetRaceProgram", New Object() {tid, rac}, Me.GetRaceProgramOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnGetRaceProgramOperationCompleted(ByVal arg As Object)
+            If (Not (Me.GetRaceProgramCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent GetRaceProgramCompleted(Me, New GetRaceProgramCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
         
     End Class
     

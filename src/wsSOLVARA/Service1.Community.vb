@@ -12,6 +12,229 @@ Namespace wsSOLVARA
     Partial Public Class Service1
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/SetLogall", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function SetLogall(ByVal n As Integer) As Integer
+            ' With Option Strict Off, an empty result converts to 0, which cannot be told apart
+            ' from a real 0 returned by the service.
+            Dim results() As Object = Me.Invoke("SetLogall", New Object() {n})
+            Return CType(results(0),Integer)
+        End Function
+        
+        Public Function BeginSetLogall(ByVal n As Integer, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("SetLogall", New Object() {n}, callback, asyncState)
+        End Function
+        
+        Public Function EndSetLogall(ByVal asyncResult As System.IAsyncResult) As Integer
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),Integer)
+        End Function
+        
+        Public Overloads Sub SetLogallAsync(ByVal n As Integer)
+            Me.SetLogallAsync(n, Nothing)
+        End Sub
+        
+        Public Overloads Sub SetLogallAsync(ByVal n As Integer, ByVal userState As Object)
+            If (Me.SetLogallOperationCompleted Is Nothing) Then
+                Me.SetLogallOperationCompleted = AddressOf Me.OnSetLogallOperationCompleted
+            End If
+            Me.InvokeAsync("SetLogall", New Object() {n}, Me.SetLogallOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnSetLogallOperationCompleted(ByVal arg As Object)
+            If (Not (Me.SetLogallCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent SetLogallCompleted(Me, New SetLogallCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/AdjustAccount", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function AdjustAccount(ByVal lid As Long, ByVal amt As Double, ByVal whi As String) As String
+            ' amt travels as a binary Double, so many decimal amounts are not exact. For example,
+            ' 0.1 + 0.2 gives 0.30000000000000004, and any rounding to cents must happen before
+            ' this call.
+            Dim results() As Object = Me.Invoke("AdjustAccount", New Object() {lid, amt, whi})
+            ' The outcome comes back only as text. No exception is raised when the service
+            ' declines the adjustment.
+            Return CType(results(0),String)
+        End Function
+        
+        Public Function BeginAdjustAccount(ByVal lid As Long, ByVal amt As Double, ByVal whi As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("AdjustAccount", New Object() {lid, amt, whi}, callback, asyncState)
+        End Function
+        
+        Public Function EndAdjustAccount(ByVal asyncResult As System.IAsyncResult) As String
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),String)
+        End Function
+        
+        Public Overloads Sub AdjustAccountAsync(ByVal lid As Long, ByVal amt As Double, ByVal whi As String)
+            Me.AdjustAccountAsync(lid, amt, whi, Nothing)
+        End Sub
+        
+        Public Overloads Sub AdjustAccountAsync(ByVal lid As Long, ByVal amt As Double, ByVal whi As String, ByVal userState As Object)
+            If (Me.AdjustAccountOperationCompleted Is Nothing) Then
+                Me.AdjustAccountOperationCompleted = AddressOf Me.OnAdjustAccountOperationCompleted
+            End If
+            Me.InvokeAsync("AdjustAccount", New Object() {lid, amt, whi}, Me.AdjustAccountOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnAdjustAccountOperationCompleted(ByVal arg As Object)
+            If (Not (Me.AdjustAccountCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent AdjustAccountCompleted(Me, New AdjustAccountCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/SetupGWS", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function SetupGWS(ByVal cm As String) As String
+            ' cm is passed through unchanged. Its content and meaning are defined by the service
+            ' alone.
+            Dim results() As Object = Me.Invoke("SetupGWS", New Object() {cm})
+            Return CType(results(0),String)
+        End Function
+        
+        Public Function BeginSetupGWS(ByVal cm As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("SetupGWS", New Object() {cm}, callback, asyncState)
+        End Function
+        
+        Public Function EndSetupGWS(ByVal asyncResult As System.IAsyncResult) As String
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),String)
+        End Function
+        
+        Public Overloads Sub SetupGWSAsync(ByVal cm As String)
+            Me.SetupGWSAsync(cm, Nothing)
+        End Sub
+        
+        Public Overloads Sub SetupGWSAsync(ByVal cm As String, ByVal userState As Object)
+            If (Me.SetupGWSOperationCompleted Is Nothing) Then
+                Me.SetupGWSOperationCompleted = AddressOf Me.OnSetupGWSOperationCompleted
+            End If
+            Me.InvokeAsync("SetupGWS", New Object() {cm}, Me.SetupGWSOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnSetupGWSOperationCompleted(ByVal arg As Object)
+            If (Not (Me.SetupGWSCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent SetupGWSCompleted(Me, New SetupGWSCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/ByPassIneda", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function ByPassIneda(ByVal isw As Boolean) As String
+            ' isw is sent as an XML boolean, true or false.
+            Dim results() As Object = Me.Invoke("ByPassIneda", New Object() {isw})
+            Return CType(results(0),String)
+        End Function
+        
+        Public Function BeginByPassIneda(ByVal isw As Boolean, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("ByPassIneda", New Object() {isw}, callback, asyncState)
+        End Function
+        
+        Public Function EndByPassIneda(ByVal asyncResult As System.IAsyncResult) As String
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),String)
+        End Function
+        
+        Public Overloads Sub ByPassInedaAsync(ByVal isw As Boolean)
+            Me.ByPassInedaAsync(isw, Nothing)
+        End Sub
+        
+        Public Overloads Sub ByPassInedaAsync(ByVal isw As Boolean, ByVal userState As Object)
+            If (Me.ByPassInedaOperationCompleted Is Nothing) Then
+                Me.ByPassInedaOperationCompleted = AddressOf Me.OnByPassInedaOperationCompleted
+            End If
+            Me.InvokeAsync("ByPassIneda", New Object() {isw}, Me.ByPassInedaOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnByPassInedaOperationCompleted(ByVal arg As Object)
+            If (Not (Me.ByPassInedaCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent ByPassInedaCompleted(Me, New ByPassInedaCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/SetORGpassword", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function SetORGpassword(ByVal org As String, ByVal pwd As Single) As String
+            ' pwd travels as a Single, which holds every integer exactly only up to 16,777,216.
+            ' For example, 16,777,217 is sent as 16,777,216, so larger numeric values arrive
+            ' altered.
+            Dim results() As Object = Me.Invoke("SetORGpassword", New Object() {org, pwd})
+            Return CType(results(0),String)
+        End Function
+        
+        Public Function BeginSetORGpassword(ByVal org As String, ByVal pwd As Single, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("SetORGpassword", New Object() {org, pwd}, callback, asyncState)
+        End Function
+        
+        Public Function EndSetORGpassword(ByVal asyncResult As System.IAsyncResult) As String
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),String)
+        End Function
+        
+        Public Overloads Sub SetORGpasswordAsync(ByVal org As String, ByVal pwd As Single)
+            Me.SetORGpasswordAsync(org, pwd, Nothing)
+        End Sub
+        
+        Public Overloads Sub SetORGpasswordAsync(ByVal org As String, ByVal pwd As Single, ByVal userState As Object)
+            If (Me.SetORGpasswordOperationCompleted Is Nothing) Then
+                Me.SetORGpasswordOperationCompleted = AddressOf Me.OnSetORGpasswordOperationCompleted
+            End If
+            Me.InvokeAsync("SetORGpassword", New Object() {org, pwd}, Me.SetORGpasswordOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnSetORGpasswordOperationCompleted(ByVal arg As Object)
+            If (Not (Me.SetORGpasswordCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent SetORGpasswordCompleted(Me, New SetORGpasswordCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/SetBaseRate", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function SetBaseRate(ByVal org As String, ByVal exr As Double) As String
+            ' exr is a Double and is subject to the same binary rounding as amounts in
+            ' AdjustAccount. The rate is sent exactly as passed, with no range check here.
+            Dim results() As Object = Me.Invoke("SetBaseRate", New Object() {org, exr})
+            Return CType(results(0),String)
+        End Function
+        
+        Public Function BeginSetBaseRate(ByVal org As String, ByVal exr As Double, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+            Return Me.BeginInvoke("SetBaseRate", New Object() {org, exr}, callback, asyncState)
+        End Function
+        
+        Public Function EndSetBaseRate(ByVal asyncResult As System.IAsyncResult) As String
+            Dim results() As Object = Me.EndInvoke(asyncResult)
+            Return CType(results(0),String)
+        End Function
+        
+        Public Overloads Sub SetBaseRateAsync(ByVal org As String, ByVal exr As Double)
+            Me.SetBaseRateAsync(org, exr, Nothing)
+        End Sub
+        
+        Public Overloads Sub SetBaseRateAsync(ByVal org As String, ByVal exr As Double, ByVal userState As Object)
+            If (Me.SetBaseRateOperationCompleted Is Nothing) Then
+                Me.SetBaseRateOperationCompleted = AddressOf Me.OnSetBaseRateOperationCompleted
+            End If
+            Me.InvokeAsync("SetBaseRate", New Object() {org, exr}, Me.SetBaseRateOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnSetBaseRateOperationCompleted(ByVal arg As Object)
+            If (Not (Me.SetBaseRateCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent SetBaseRateCompleted(Me, New SetBaseRateCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/SetPotsRate", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function SetPotsRate(ByVal org As String, ByVal exo As Double) As String
+            ' SetPotsRate can be called here only in this blocking form. Calling it from the UI
+            ' thread freezes the form until the reply or the timeout.
+            Dim results() As Object = Me.Invoke("SetPotsRate", New Object() {org, exo})
+            ' A reply without a value yields Nothing, not an empty string.
+            Return CType(results(0),String)
+        End Function
+        
+        
         '''<remarks/>
         Public Function BeginSetPotsRate(ByVal org As String, ByVal exo As Double, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
             ' The name passed to BeginInvoke must match a method on this class that carries
@@ -489,98 +712,6 @@ Namespace wsSOLVARA
                 RaiseEvent GetAxsControlCompleted(Me, New GetAxsControlCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
             End If
         End Sub
-        
-        '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetTracks", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-        Public Function GetTracks(ByVal lid As Long) As Tracks
-            ' lid is sent as an xsd:long, so values above the Integer range travel intact.
-            Dim results() As Object = Me.Invoke("GetTracks", New Object() {lid})
-            Return CType(results(0),Tracks)
-        End Function
-        
-        '''<remarks/>
-        Public Function BeginGetTracks(ByVal lid As Long, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
-            Return Me.BeginInvoke("GetTracks", New Object() {lid}, callback, asyncState)
-        End Function
-        
-        '''<remarks/>
-        Public Function EndGetTracks(ByVal asyncResult As System.IAsyncResult) As Tracks
-            Dim results() As Object = Me.EndInvoke(asyncResult)
-            Return CType(results(0),Tracks)
-        End Function
-        
-        '''<remarks/>
-        Public Overloads Sub GetTracksAsync(ByVal lid As Long)
-            Me.GetTracksAsync(lid, Nothing)
-        End Sub
-        
-        '''<remarks/>
-        Public Overloads Sub GetTracksAsync(ByVal lid As Long, ByVal userState As Object)
-            If (Me.GetTracksOperationCompleted Is Nothing) Then
-                Me.GetTracksOperationCompleted = AddressOf Me.OnGetTracksOperationCompleted
-            End If
-            Me.InvokeAsync("GetTracks", New Object() {lid}, Me.GetTracksOperationCompleted, userState)
-        End Sub
-        
-        Private Sub OnGetTracksOperationCompleted(ByVal arg As Object)
-            If (Not (Me.GetTracksCompletedEvent) Is Nothing) Then
-                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
-                RaiseEvent GetTracksCompleted(Me, New GetTracksCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
-            End If
-        End Sub
-        
-        '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetRaces", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-        Public Function GetRaces(ByVal tid As String) As Races
-            ' GetRaces and GetScratches both return a Races object, so one result type serves both
-            ' calls.
-            Dim results() As Object = Me.Invoke("GetRaces", New Object() {tid})
-            Return CType(results(0),Races)
-        End Function
-        
-        '''<remarks/>
-        Public Function BeginGetRaces(ByVal tid As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
-            Return Me.BeginInvoke("GetRaces", New Object() {tid}, callback, asyncState)
-        End Function
-        
-        '''<remarks/>
-        Public Function EndGetRaces(ByVal asyncResult As System.IAsyncResult) As Races
-            ' One result slot only: results(0) is the return value, and this operation defines no
-            ' out parameters.
-            Dim results() As Object = Me.EndInvoke(asyncResult)
-            Return CType(results(0),Races)
-        End Function
-        
-        '''<remarks/>
-        Public Overloads Sub GetRacesAsync(ByVal tid As String)
-            Me.GetRacesAsync(tid, Nothing)
-        End Sub
-        
-        '''<remarks/>
-        Public Overloads Sub GetRacesAsync(ByVal tid As String, ByVal userState As Object)
-            If (Me.GetRacesOperationCompleted Is Nothing) Then
-                Me.GetRacesOperationCompleted = AddressOf Me.OnGetRacesOperationCompleted
-            End If
-            Me.InvokeAsync("GetRaces", New Object() {tid}, Me.GetRacesOperationCompleted, userState)
-        End Sub
-        
-        Private Sub OnGetRacesOperationCompleted(ByVal arg As Object)
-            If (Not (Me.GetRacesCompletedEvent) Is Nothing) Then
-                ' Results, Error and Cancelled are copied straight from the proxy's own arguments.
-                ' A cancelled call still raises this event, with Cancelled set.
-                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
-                RaiseEvent GetRacesCompleted(Me, New GetRacesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
-            End If
-        End Sub
-        
-        '''<remarks/>
-        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://gws.galvatec.com/GetScratches", RequestNamespace:="http://gws.galvatec.com/", ResponseNamespace:="http://gws.galvatec.com/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
-        Public Function GetScratches(ByVal tid As String, ByVal r1 As Integer, ByVal r2 As Integer) As Races
-            ' The order tid, r1, r2 is positional. Swapping r1 and r2 sends each value under the
-            ' other element's name without any error on this side.
-            Dim results() As Object = Me.Invoke("GetScratches", New Object() {tid, r1, r2})
-            Return CType(results(0),Races)
-        End Function
         
     End Class
     
