@@ -4,6 +4,11 @@ Imports C1.C1PrintDocument
 Imports C1.Win.C1PrintPreview
 Imports Buttons
 Imports System.Drawing.Image
+Imports System.IO.Ports
+Imports System.Drawing.Printing
+Imports System.ComponentModel
+Imports System.Drawing.Text
+Imports System.Net.Mail
 
 
 Partial Public Class TermComsMain
