@@ -410,7 +410,7 @@ Partial Public Class TermComsMain
     End Sub
 
 
-    Private Sub lstOrg_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstOrg.Click
+    Private Sub lstOrg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstOrg.Click
         org = lstOrg.Text
         SelectOrganization()
     End Sub
@@ -420,7 +420,7 @@ Partial Public Class TermComsMain
         SelectGroup()
     End Sub
 
-    Private Sub lstVen_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstVen.Click
+    Private Sub lstVen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstVen.Click
         ven = lstVen.Text
         SelectVenue()
     End Sub
@@ -493,7 +493,7 @@ Partial Public Class TermComsMain
         AddNewGroup()
     End Sub
 
-    Private Sub btnAddVenue_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddVenue.Click
+    Private Sub btnAddVenue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddVenue.Click
         AddNewVenue()
     End Sub
 
@@ -533,14 +533,14 @@ Partial Public Class TermComsMain
         ResetTid()
     End Sub
 
-    Private Sub btnSave_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         UpdateVenue()
     End Sub
 
     ''' <summary>
     ''' End stops the process at once, without raising the form closing events.
     ''' </summary>
-    Private Sub btnClose_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         End
     End Sub
 
